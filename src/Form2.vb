@@ -1240,6 +1240,10 @@ L0:
     Private Sub pbCrt_MouseLeave(sender As Object, e As EventArgs) Handles pbCrt.MouseLeave
         ToolTip1.Hide(sender)
     End Sub
+    ''' <summary>Report types whose forms this version does not hold.</summary>
+    Private Sub NoFrm(ByVal code As String)
+        mBox(code & " - форма звіту відсутня у цій версії програми", 1, 0, "ОК")
+    End Sub
     ''' <summary>
     ''' Decodes GUIDzv into ZV, TP, YR, MN and CN, reloads the taxpayer data, and opens the matching
     ''' report form for the working date.
@@ -1279,13 +1283,9 @@ L0:
             ' dates before a cutoff open the older form.
             Select Case Frm
                 Case 1
-                    waiter(Me, True)
-                    JE04.Show()
-                    waiter(Me, False)
+                    NoFrm("JE04") : Exit Sub
                 Case 2
-                    waiter(Me, True)
-                    J05001.Show()
-                    waiter(Me, False)
+                    NoFrm("J05001") : Exit Sub
                 Case 3
                     If FJ = "F" Then
                         J01033.Show()
@@ -1296,6 +1296,7 @@ L0:
                     waiter(Me, True)
                     If (tmpFDate.Year * 100 + tmpFDate.Month) < 201504 Then
                         J01001.Show()
+                        waiter(Me, False)
                     Else
                         J0100104.Show()
                         waiter(Me, False)
@@ -1307,9 +1308,9 @@ L0:
                         JE05.Show()
                     End If
                 Case 6
-                    J02095.Show()
+                    NoFrm("J02095") : Exit Sub
                 Case 7
-                    J30010.Show()
+                    NoFrm("J30010") : Exit Sub
                 Case 8
                     If (tmpFDate.Year * 100 + tmpFDate.Month) < 201801 Then
                         J06020.Show()
@@ -1318,22 +1319,22 @@ L0:
                     End If
                 Case 9
                     If (tmpFDate.Year * 100 + tmpFDate.Month) < 201604 Then
-                        J08001.Show()
+                        NoFrm("J08001") : Exit Sub
                     Else
-                        J0800104.Show()
+                        NoFrm("J0800104") : Exit Sub
                     End If
                 Case 10
-                    J01038.Show()
+                    NoFrm("J01038") : Exit Sub
 
                 Case 11
-                    J05002.Show()
+                    NoFrm("J05002") : Exit Sub
                 Case 12
-                    J03020.Show()
+                    NoFrm("J03020") : Exit Sub
                 Case 15
-                    FormStat.Show()
+                    NoFrm("FormStat") : Exit Sub
 
                 Case 16
-                    J02014.Show()
+                    NoFrm("J02014") : Exit Sub
                 Case 17
                     J01019.Show()
                 Case 18
@@ -1343,9 +1344,9 @@ L0:
                         J0108104.Show()
                     End If
                 Case 19
-                    J03021.Show()
+                    NoFrm("J03021") : Exit Sub
                 Case 20
-                    Jxxxxx.Show()
+                    NoFrm("Jxxxxx") : Exit Sub
             End Select
 
             ' The dialog is hidden, not closed, so that it stays available while the report form

@@ -70,7 +70,7 @@ Partial Public Class J0100104
             ' The key is compared with the first 18 characters of GUIDzv, so it must come out at
             ' exactly 18 characters or nothing matches. Right("00" & MN, 2) pads the month, so 3
             ' becomes "03".
-            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & ZV & 1 & YR & Right("00" & MN, 2))
+            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & ZV & 1 & YR & Strings.Right("00" & MN, 2))
             readZvit = comZvit.ExecuteReader()
             If readZvit.HasRows Then
                 Dim row As Data.Common.DbDataRecord
@@ -106,11 +106,11 @@ Partial Public Class J0100104
             comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
             ' The digit 2 report for the same period is tried first, and the digit 1 report is the
             ' fallback.
-            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & ZV & 2 & YR & Right("00" & MN, 2))
+            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & ZV & 2 & YR & Strings.Right("00" & MN, 2))
             readZvit = comZvit.ExecuteReader()
             If readZvit.HasRows = False Then
                 comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
-                comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & ZV & 1 & YR & Right("00" & MN, 2))
+                comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & ZV & 1 & YR & Strings.Right("00" & MN, 2))
                 readZvit = comZvit.ExecuteReader()
             End If
 
@@ -223,11 +223,11 @@ Partial Public Class J0100104
                     ' one month is summed.
                     For c_MN = 4 To 1 Step -1
                         comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
-                        comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 32 & YR & Right("00" & c_MN, 2))
+                        comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 32 & YR & Strings.Right("00" & c_MN, 2))
                         readZvit = comZvit.ExecuteReader()
                         If readZvit.HasRows = False Then
                             comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
-                            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 31 & YR & Right("00" & c_MN, 2))
+                            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 31 & YR & Strings.Right("00" & c_MN, 2))
                             readZvit = comZvit.ExecuteReader()
                         End If
                         If readZvit.HasRows Then
@@ -254,11 +254,11 @@ Partial Public Class J0100104
                             ' the search above, every month from 12 down to 1 that has data is
                             ' summed.
                             comZvit = New OleDbCommand("SELECT distinct * FROM ZV where left(GUIDzv,18)=? AND ROW<11;", dbZvit)
-                            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 62 & YR & Right("00" & c_MN2, 2))
+                            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 62 & YR & Strings.Right("00" & c_MN2, 2))
                             readZvit = comZvit.ExecuteReader()
                             If readZvit.HasRows = False Then
                                 comZvit = New OleDbCommand("SELECT distinct * FROM ZV where left(GUIDzv,18)=? AND ROW<11;", dbZvit)
-                                comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 61 & YR & Right("00" & c_MN2, 2))
+                                comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 61 & YR & Strings.Right("00" & c_MN2, 2))
                                 readZvit = comZvit.ExecuteReader()
                             End If
                             If readZvit.HasRows Then
@@ -280,11 +280,11 @@ Partial Public Class J0100104
                     ' column 5 and their p17 to column 6.
                     For c_MN3 = 12 To 1 Step -1
                         comZvit = New OleDbCommand("SELECT distinct * FROM ZV where left(GUIDzv,18)=? and ROW<1500;", dbZvit)
-                        comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 12 & YR & Right("00" & c_MN3, 2))
+                        comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 12 & YR & Strings.Right("00" & c_MN3, 2))
                         readZvit = comZvit.ExecuteReader()
                         If readZvit.HasRows = False Then
                             comZvit = New OleDbCommand("SELECT distinct * FROM ZV where left(GUIDzv,18)=? and ROW<1500;", dbZvit)
-                            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 11 & YR & Right("00" & c_MN3, 2))
+                            comZvit.Parameters.AddWithValue("@key", Mid(GUIDzv, 1, 10) & 11 & YR & Strings.Right("00" & c_MN3, 2))
                             readZvit = comZvit.ExecuteReader()
                         End If
 

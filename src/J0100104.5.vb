@@ -1,15 +1,9 @@
-#If Zvit = "J01" Then
-
 Option Explicit On
 Imports System.Data.OleDb
 Partial Public Class J0100104
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents cmbTabl As System.Windows.Forms.ComboBox
-    Friend WithEvents chkLIQ As System.Windows.Forms.CheckBox
-    Friend WithEvents txt005 As System.Windows.Forms.TextBox
 
-    Dim FileND As String
     Private Sub FieldSave(Optional ByVal FromForm As Boolean = False)
         Dim i As Integer, ii As Integer, jj As Integer, nn As Integer = 0
         Dim cmd As OleDbCommand = New OleDbCommand
@@ -26,7 +20,7 @@ Partial Public Class J0100104
         If Not FromForm Then CN = CInt(IIf(CN = 99, 1, CN + 1))
         ' The new version number becomes the last two characters of the key, so CN = 7 gives a key
         ' ending "07".
-        GUIDzv = Left(GUIDzv, 18) + Right("00" & CN, 2)
+        GUIDzv = Strings.Left(GUIDzv, 18) + Strings.Right("00" & CN, 2)
         ' Dates go between # signs in month/day/year order, with slashes.
         cmd.CommandText = "INSERT INTO ZVREG VALUES ('" + TN + "'," & ZV & "," & TP & "," & MN & "," & YR & "," & CN & ",'','" & GUIDzv & "','',#" & DReg.ToString("MM.dd.yyyy").Replace(".", "/") & "#)"
         cmd.ExecuteNonQuery()
@@ -102,7 +96,7 @@ Partial Public Class J0100104
     End Sub
 
     Private Sub mnuExp2Flash_Click()
-        FileN = cDPI & Right("0000000000" & TN, 10) + FJ & "01*" & TP & CN.ToString("000000000") + "*" & YR & cDPI & ".xml"
+        FileN = cDPI & Strings.Right("0000000000" & TN, 10) + FJ & "01*" & TP & CN.ToString("000000000") + "*" & YR & cDPI & ".xml"
         ExpFlash(FileN)
     End Sub
 
@@ -148,4 +142,3 @@ Partial Public Class J0100104
     End Sub
 End Class
 
-#End If

@@ -17,7 +17,7 @@ Partial Public Class J01081
         On Error Resume Next
         lblTin.Text = Trim(IIf(FZVIT, Form1.lstRee.Text, Form3.List1.Text))
         ' Names longer than 77 characters are cut to 74 plus "...", which keeps the label at 77.
-        If Len(lblTin.Text) > 77 Then lblTin.Text = Left(lblTin.Text, 74) & "..."
+        If Len(lblTin.Text) > 77 Then lblTin.Text = Strings.Left(lblTin.Text, 74) & "..."
         ' This default holds only when no ROW 0 is saved, because ROW 0 sets chkLIQ again.
         If YR = Year(Now) Then chkLIQ.Checked = True
 

@@ -231,7 +231,7 @@ Partial Public Class J30005
         If Not FromForm Then CN = IIf(CN = 99, 1, CN + 1)
 
         ' The last two characters become the zero-padded counter. For example, CN = 7 gives "07".
-        GUIDzv = Left(GUIDzv, 18) & Right("00" & CN, 2)
+        GUIDzv = Strings.Left(GUIDzv, 18) & Strings.Right("00" & CN, 2)
 
         Com.Parameters.Clear()
         ' OLE DB placeholders are positional, so TN must be added before GUIDzv. Access date

@@ -36,7 +36,7 @@ Partial Public Class J30005
         ' Name layout is cDPI, TN padded to 10, cDoc, cDocSub, cDocVer, "1", CN padded to 9,
         ' "512", YR, cDPI. Right keeps the last digits, so TN "12345678" becomes "0012345678" and
         ' a longer TN loses its leading digits.
-        FileN = cDPI & Right("0000000000" & TN, 10) & cDoc & cDocSub & cDocVer & 1 & Right("000000000" & CN, 9) & "512" & YR & cDPI
+        FileN = cDPI & Strings.Right("0000000000" & TN, 10) & cDoc & cDocSub & cDocVer & 1 & Strings.Right("000000000" & CN, 9) & "512" & YR & cDPI
 
 
         Dim dbCommand As OleDbCommand

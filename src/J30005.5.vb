@@ -13,7 +13,7 @@ Partial Public Class J30005
         ' position 15 select the .fo template.
         While Dir(iDir & "\*" & TN & cDoc & "*.xml") <> ""
             TemP = Dir(iDir & "\*" & TN & cDoc & "*.xml")
-            Call PrnZvit(cmdJ & " -xml """ & iDir & "\" & Left(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 43) & ".xml"" -xsl """ & Application.StartupPath & "\fop\" & Mid(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 15, 8) & ".fo"" -pdf """ & iDir & "\" & Left(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 43) & ".pdf""", Left(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 43), Mid(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 15, 8))
+            Call PrnZvit(cmdJ & " -xml """ & iDir & "\" & Strings.Left(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 43) & ".xml"" -xsl """ & Application.StartupPath & "\fop\" & Mid(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 15, 8) & ".fo"" -pdf """ & iDir & "\" & Strings.Left(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 43) & ".pdf""", Strings.Left(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 43), Mid(Dir(iDir & "\*" & TN & cDoc & "*.xml"), 15, 8))
         End While
     End Sub
 #End Region
@@ -22,7 +22,7 @@ Partial Public Class J30005
     Private Sub mnuExp2Flash_Click(ByRef Dod As Byte)
         ' TN is padded to 10 digits and CN to 9, so "123" becomes "0000000123". "F30*5*" stays a
         ' wildcard pattern in the name.
-        FileN = cDPI & Right("0000000000" & TN, 10) & "F30*5*" & 1 & Right("000000000" & CN, 9) & "512" & YR & cDPI & ".xml"
+        FileN = cDPI & Strings.Right("0000000000" & TN, 10) & "F30*5*" & 1 & Strings.Right("000000000" & CN, 9) & "512" & YR & cDPI & ".xml"
         Call ExpFlash(FileN)
     End Sub
 #End Region

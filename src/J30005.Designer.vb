@@ -1,5 +1,45 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class J30005
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lblSPR As System.Windows.Forms.Label
+    Friend WithEvents sh1 As System.Windows.Forms.TextBox
+    Friend WithEvents sh2 As System.Windows.Forms.TextBox
+    Friend WithEvents sh3 As System.Windows.Forms.TextBox
+    Friend WithEvents sh4 As System.Windows.Forms.TextBox
+    Friend WithEvents sh5 As System.Windows.Forms.TextBox
+    Friend WithEvents sh6 As System.Windows.Forms.TextBox
+    Friend WithEvents txt201 As System.Windows.Forms.TextBox
+    Friend WithEvents txt202 As System.Windows.Forms.TextBox
+    Friend WithEvents tsKVED As System.Windows.Forms.ToolStripStatusLabel
+
 
     Friend WithEvents lblTin As System.Windows.Forms.Label
     Friend WithEvents Gr1 As System.Windows.Forms.GroupBox

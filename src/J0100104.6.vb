@@ -1,0 +1,5 @@
+Partial Public Class J0100104
+    Private Sub formFile(ByVal NoPrn As Boolean)
+        Throw New NotImplementedException("Income and property declaration: J01001 and J0100104")
+    End Sub
+End Class

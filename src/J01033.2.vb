@@ -1,0 +1,5 @@
+Partial Public Class J01033
+    Private Sub formFile5(ByVal NoPrn As Boolean)
+        Throw New NotImplementedException("Single tax returns: J01033 (individual entrepreneur) and J01035 (legal entity)")
+    End Sub
+End Class

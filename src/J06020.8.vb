@@ -1,0 +1,8 @@
+Partial Public Class J06020
+    Private Sub formFile(ByVal NoPrn As Boolean)
+        Throw New NotImplementedException("Land payment declaration: J06020 and J0602006")
+    End Sub
+    Private Sub InitializeComponent()
+        Throw New NotImplementedException("Land payment declaration: J06020 and J0602006")
+    End Sub
+End Class
