@@ -39,6 +39,7 @@ Public Class J01033
     Private Sub FormZv3_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles MyBase.Load
         Dim n, m As Integer
+        ReDim Pole(9, 9)
 
         Me.Icon = Form1.Icon
         Me.Text = Application.ProductName & " " & Application.ProductVersion & " - Єдиний податок (" & MN & "'" & YR & ")"

@@ -20,6 +20,7 @@ Public Class J01035
     End Sub
     Private Sub FormZv3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Cnt As Integer, Row As Integer, Col As Integer, i As Integer
+        ReDim Pole(4, 4)
         Me.Icon = Form1.Icon
         Me.Text = Application.ProductName & " " & Application.ProductVersion & " - Єдиний податок (" & MN & "'" & YR & ")"
         On Error Resume Next
