@@ -173,9 +173,9 @@ Public Class Form4
             cmdTIN.Parameters.AddWithValue("?", crTIN)
             rdrTIN = cmdTIN.ExecuteReader()
             rdrTIN.Read()
-            ' Dir returns "" when Reestr.mdb is not beside the program. In that case, or when mBox
+            ' Dir returns "" when reestr.mdb is not beside the program. In that case, or when mBox
             ' returns 0, defaults come from the last REG row instead of the registry.
-            If Dir(Application.StartupPath() & "\Reestr.mdb") <> "" Then
+            If Dir(Application.StartupPath() & "\reestr.mdb") <> "" Then
                 i = mBox("Завантажити дані з Реєстру ПП?", 2, 1, "Ні", "Так", "", "", 1)
             Else
                 i = 0
@@ -251,7 +251,7 @@ Public Class Form4
             Else
                 Dim Reestr As New OleDbConnection _
                                 ("PROVIDER = Microsoft.Jet.OLEDB.4.0; DATA SOURCE =" & _
-                                Application.StartupPath() & "\Reestr.mdb")
+                                Application.StartupPath() & "\reestr.mdb")
                 Reestr.Open()
                 ' crTIN is read only after Form3 closes.
                 Form3.ShowDialog()

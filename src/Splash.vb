@@ -94,7 +94,7 @@ er:
         If Dir(Application.StartupPath & "\Zvit.ldb") = "" Then PckDB()
 
         'Which Zvit
-        If Dir(Application.StartupPath & "\Reestr.mdb") = "" Then
+        If Dir(Application.StartupPath & "\reestr.mdb") = "" Then
             FZVIT = True : Form1.Show() : Form1.txtPoisk.Focus()
         Else
             ' On a network drive the question is skipped and Form3 always opens.

@@ -1,0 +1,49 @@
+-- Spr.mdb (dbSpr): reference tables the program reads; one region (Полтавська, 16) with its tax office.
+CREATE TABLE D_opf (KD INT, NU VARCHAR(100));
+INSERT INTO D_opf VALUES (240, 'Товариство з обмеженою відповідальністю'), (910, 'Підприємець-фізична особа');
+CREATE TABLE KVED (KVED VARCHAR(10), CLASS INT, PERCENT DOUBLE);
+INSERT INTO KVED VALUES ('47.11', 1, 36.76);
+CREATE TABLE d_kved (KOD VARCHAR(10), NU VARCHAR(255));
+INSERT INTO d_kved VALUES ('_47.11', 'Роздрібна торгівля в неспеціалізованих магазинах переважно продуктами харчування, напоями та тютюновими виробами');
+-- Region row (empty T_POINT, postcode ...000), the city, a district (its name with "/") and a village of it.
+CREATE TABLE D_11city (C_CITY INT, C_REGION INT, C_DISTR INT, C_TERRIT VARCHAR(10), T_POINT VARCHAR(1), NAME VARCHAR(100),
+  ZIP_CODE VARCHAR(5), PFIX_TEL VARCHAR(10));
+INSERT INTO D_11city VALUES
+  (16000, 16, 0, '5300000000', '', 'ПОЛТАВСЬКА ОБЛАСТЬ/М.ПОЛТАВА', '36000', '0532'),
+  (16001, 16, 1, '5310100000', 'М', 'ПОЛТАВА', '36000', '0532'),
+  (16002, 16, 2, '5324800000', '', 'ПОЛТАВСЬКИЙ РАЙОН/М.ПОЛТАВА', '38700', '05325'),
+  (16003, 16, 2, '5324885001', 'С', 'ТЕРЕШКИ', '38762', '05325');
+CREATE TABLE D_11tstr (T_STREET INT, SHORT VARCHAR(10), NAME VARCHAR(50));
+INSERT INTO D_11tstr VALUES (1, 'ВУЛ.', 'ВУЛИЦЯ'), (2, 'ПРОВ.', 'ПРОВУЛОК');
+CREATE TABLE d_raj_00 (C_REG INT, C_RAJ INT, C_STI INT, OZNBD INT, NAME_STI VARCHAR(255), ADRESS VARCHAR(255));
+INSERT INTO d_raj_00 VALUES (16, 1, 1601, 1601, 'ГУ ДПС У ПОЛТАВСЬКІЙ ОБЛАСТІ', '36014, М.ПОЛТАВА, ВУЛ.ЄВРОПЕЙСЬКА, 4');
+CREATE TABLE ORGS (DPI VARCHAR(4), PFU VARCHAR(5), PFU_2 VARCHAR(5), PFUO VARCHAR(5));
+INSERT INTO ORGS VALUES ('1601', '16101', '1601', '16001');
+CREATE TABLE D_BANK (MFO INT, SHORTNAME VARCHAR(100));
+INSERT INTO D_BANK VALUES (305299, 'АТ КБ "ПРИВАТБАНК"'), (300465, 'АТ "ОЩАДБАНК"');
+-- Minimum wage (ZN) and subsistence minimum (PM) for each month.
+CREATE TABLE MINZP (YR INT, MN INT, ZN DOUBLE, PM DOUBLE);
+WITH RECURSIVE m(n) AS (SELECT 1 UNION ALL SELECT n + 1 FROM m WHERE n < 12)
+INSERT INTO MINZP SELECT y, n,
+  CASE y WHEN 2015 THEN 1218 WHEN 2016 THEN (CASE WHEN n < 5 THEN 1378 WHEN n < 12 THEN 1450 ELSE 1600 END)
+    WHEN 2017 THEN 3200 WHEN 2018 THEN 3723 WHEN 2019 THEN 4173 WHEN 2020 THEN (CASE WHEN n < 9 THEN 4723 ELSE 5000 END)
+    WHEN 2021 THEN (CASE WHEN n < 12 THEN 6000 ELSE 6500 END) WHEN 2022 THEN (CASE WHEN n < 10 THEN 6500 ELSE 6700 END)
+    WHEN 2023 THEN 6700 WHEN 2024 THEN (CASE WHEN n < 4 THEN 7100 ELSE 8000 END) WHEN 2025 THEN 8000 ELSE 8647 END,
+  CASE y WHEN 2015 THEN 1218 WHEN 2016 THEN (CASE WHEN n < 5 THEN 1378 WHEN n < 12 THEN 1450 ELSE 1600 END)
+    WHEN 2017 THEN (CASE WHEN n < 5 THEN 1600 WHEN n < 12 THEN 1684 ELSE 1762 END)
+    WHEN 2018 THEN (CASE WHEN n < 7 THEN 1762 WHEN n < 12 THEN 1841 ELSE 1921 END)
+    WHEN 2019 THEN (CASE WHEN n < 7 THEN 1921 WHEN n < 12 THEN 2007 ELSE 2102 END)
+    WHEN 2020 THEN (CASE WHEN n < 7 THEN 2102 WHEN n < 12 THEN 2197 ELSE 2270 END)
+    WHEN 2021 THEN (CASE WHEN n < 7 THEN 2270 WHEN n < 12 THEN 2379 ELSE 2481 END)
+    WHEN 2022 THEN 2481 WHEN 2023 THEN 2684 WHEN 2026 THEN 3328 ELSE 3028 END
+FROM m, (SELECT 2015 + n - 1 AS y FROM m);
+-- NBU discount rate changes, in date order (stav_NBU takes the last row before a day).
+CREATE TABLE STAVKA_NBU (dat INT, STAVKA DOUBLE);
+INSERT INTO STAVKA_NBU VALUES (20150304, 30), (20160429, 19), (20161028, 14), (20180907, 18), (20200612, 6),
+  (20220603, 25), (20231215, 15), (20240315, 14.5), (20240426, 13.5),
+  (20250124, 14.5), (20250307, 15.5);
+CREATE TABLE CAT_ZEM (CAT VARCHAR(5), NAME VARCHAR(255));
+INSERT INTO CAT_ZEM VALUES ('01', 'Землі сільськогосподарського призначення'),
+  ('02.01', 'Для будівництва і обслуговування житлового будинку, господарських будівель і споруд (присадибна ділянка)');
+CREATE TABLE E_PILG (KPG VARCHAR(10), NAIM_PILG VARCHAR(255));
+INSERT INTO E_PILG VALUES ('18010501', 'Особи з інвалідністю першої і другої групи (п.п. 281.1.1 ПКУ)');
