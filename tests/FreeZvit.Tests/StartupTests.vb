@@ -54,6 +54,6 @@ Public Class StartupTests
 
     <Fact>
     Public Sub ChpuTransliterates()
-        Assert.Equal("Shevchenko Taras", CHPU("Шевченко Taras"))
+        Assert.Equal("Kyyiv Taras", CHPU("Київ Taras"))
     End Sub
 End Class
