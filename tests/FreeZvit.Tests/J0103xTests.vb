@@ -23,6 +23,13 @@ Public Class J0103xTests
         Run(f, "Filler", box, EventArgs.Empty)
     End Sub
 
+    Private Shared Sub Sql(ByVal text As String)
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Application.StartupPath & "/Zvit.mdb")
+            c.Open()
+            Call New Mono.Data.Sqlite.SqliteCommand(text, c).ExecuteNonQuery()
+        End Using
+    End Sub
+
     Private Shared Function SendFile(ByVal pattern As String) As String
         Dim found() As String = IO.Directory.GetFiles(Application.StartupPath & "/send", pattern)
         Assert.Single(found)
@@ -41,7 +48,12 @@ Public Class J0103xTests
     Public Sub J01033_IncomeIsTaxedByLimitAndRate()
         TestDb.Reset()
         TestDb.AddProfile(FTIN)
+        ' The employees of the quarter's last JE04 filing.
+        Sql("INSERT INTO Zv (GUIDzv, ROW, p6) VALUES ('" & FTIN & "1120190301', 0, '4')")
         Dim f As FreeZvit.J01033 = OpenF(1, 1)
+        Assert.Equal("4", f.txt3gr90.Text)
+        ' After 2015 one payment stands for the quarter.
+        Assert.False(f.txt1gr21.Enabled)
         Type(f, f.txt1gr11, "300")
         Assert.Equal("300,00", f.txt1gr31.Text)
         ' Group 1 over its 300000 limit: the 50000 above it at 15 %.
@@ -174,10 +186,7 @@ Public Class J0103xTests
     Public Sub J01035_In2015RatesAre2And4AndAMissingOPFIsWarned()
         TestDb.Reset()
         TestDb.AddProfile(JTIN)
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Application.StartupPath & "/Zvit.mdb")
-            c.Open()
-            Call New Mono.Data.Sqlite.SqliteCommand("UPDATE REG SET OPF=0", c).ExecuteNonQuery()
-        End Using
+        Sql("UPDATE REG SET OPF=0")
         Dim f As FreeZvit.J01035 = OpenJ(1, 2, 2015)
         Assert.StartsWith("УВАГА! У профілі не вказано", FreeZvit.My.MyProject.Forms.Dialog1.Label1.Text)
         Assert.Equal("Ставка 2%", f.Label1.Text)
