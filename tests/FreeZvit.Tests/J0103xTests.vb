@@ -21,6 +21,7 @@ Public Class J0103xTests
         box.Text = text
         poleChange = True
         Run(f, "Filler", box, EventArgs.Empty)
+        poleChange = False
     End Sub
 
     Private Shared Sub Sql(ByVal text As String)
