@@ -12,6 +12,8 @@ Namespace My
             dbZvit = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & pth & "\Zvit.mdb")
             dbSpr = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & pth & "\Spr.mdb")
             dbRee = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & pth & "\reestr.mdb")
+            ' Java arguments that run Debian's FOP 2.8 (PrnZvit starts fop\lib\java.exe, a link to java, with them).
+            cmdJ = "-Djava.awt.headless=true -cp /usr/share/java/fop.jar:/usr/share/java/batik-all.jar:/usr/share/java/commons-io.jar:/usr/share/java/commons-logging.jar:/usr/share/java/xmlgraphics-commons.jar:/usr/share/java/fontbox2.jar:/usr/share/java/xml-apis-ext.jar org.apache.fop.cli.Main -c """ & pth & "\fop\conf\fop.xconf"""
             SysSep = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
             MonName = New String() {"", "Січень", "Лютий", "Березень", "Квітень", "Травень", "Червень", "Липень", "Серпень", "Вересень", "Жовтень", "Листопад", "Грудень"}
             ' Frm -> index of Form2.cmbZV after Form2_Load: column 0 the F list, column 1 the J list

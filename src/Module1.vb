@@ -570,7 +570,8 @@ L0:
         j.StartInfo.UseShellExecute = True
         j.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
         j.StartInfo.FileName = Application.StartupPath & "\fop\lib\java.exe"
-        j.StartInfo.Arguments = cmdL
+        ' java takes the paths with "/" (it reads no "\" as a separator off Windows; Windows' java takes "/").
+        j.StartInfo.Arguments = Replace(cmdL, "\", "/")
         j.Start()
         ' Waits at most 1200000 ms (20 minutes); after that the code goes on whether or not
         ' java.exe has finished.
