@@ -269,11 +269,12 @@ ErrFile2:
         dbCommand.Parameters.AddWithValue("@GUIDzv", If(GUIDzv, ""))
         dbCommand.ExecuteNonQuery()
         ' The ZvitOK button caption is passed only when ZvitOK is set. A result of 1 copies the
-        ' files to the flash drive.
+        ' files to the flash drive. The folder's last "\" is doubled so the closing quote stays a
+        ' quote (a lone \" escapes it, and Mono then refuses to start the program).
         If mBox("Файли сформовано: " & xPath & "\" & vbCrLf & ffNames, IIf(ZvitOK, 3, 2), 0, "ОК", "На флешку", IIf(ZvitOK, "ZvitOK", ""), "", 0) = 1 Then
             mnuExp2Flash_Click(5)
         Else
-            If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\""")
+            If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
     End Sub
 

@@ -272,7 +272,7 @@ On_Error_Resume_Next:
                     IIf(ZvitOK, 3, 2), 0, "ОК", "На флешку", IIf(ZvitOK, "ZvitOK", ""), "", 0) = 1 Then
                 mnuExp2Flash_Click(5)
             Else
-                If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & tmppath & "\""")
+                If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & tmppath & "\\""")
             End If
         End If
 

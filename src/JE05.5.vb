@@ -252,7 +252,7 @@ OKK:
                 Call mnuExp2Flash_Click(5)
             Else
                 ' mRes 2 starts ZvitOKpath with TN and the output folder.
-                If mRes = 2 Then System.Diagnostics.Process.Start(ZvitOKpath, TN & " """ & FN & "\""")
+                If mRes = 2 Then System.Diagnostics.Process.Start(ZvitOKpath, TN & " """ & FN & "\\""")
             End If
         End If
 

@@ -241,7 +241,7 @@ fEndP0:
                 mnuExp2Flash_Click(6)
             Else
                 If mRes = 2 Then
-                    Process.Start(ZvitOKpath, TN & " """ & DirZv & "\""")
+                    Process.Start(ZvitOKpath, TN & " """ & DirZv & "\\""")
                 End If
             End If
         End If
