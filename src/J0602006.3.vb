@@ -76,7 +76,7 @@ Partial Public Class J0602006
                         ' Only rows 1 to 15 are written into boxes here. All other rows stay
                         ' only in Pole.
                         If row.Item("ROW") < 16 Then vPanel(row.Item("ROW") \ 1500) _
-                            .Controls(row.Item("ROW") * 100 + i).Text = row.Item("p" & i)
+                            .Controls(CStr(row.Item("ROW") * 100 + i)).Text = row.Item("p" & i)
                     Next
                     Application.DoEvents()
                     Itog("")

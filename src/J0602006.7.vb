@@ -95,4 +95,12 @@ Partial Public Class J0602006
         s = InputBox("Зміст доповнення:", , Dopovnenna)
         If StrPtr(s) <> intInputBoxCancel Then Dopovnenna = s
     End Sub
+
+    Private Sub cmbType_SelectedIndexChangedHandler(ByVal sender As Object, ByVal e As EventArgs) Handles cmbType.SelectedIndexChanged
+        cmbType_SelectedIndexChanged()
+    End Sub
+
+    Private Sub mnuExp2Flash_ClickHandler(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExp2Flash.Click
+        mnuExp2Flash_Click()
+    End Sub
 End Class
