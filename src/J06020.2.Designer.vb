@@ -314,36 +314,36 @@ Partial Class J06020
         Me.txt001.Multiline = True
         Me.txt001.Name = "txt001"
         Me.txt001.ReadOnly = True
-        Me.txt001.Size = New System.Drawing.Size(30, 64)
+        Me.txt001.Size = New System.Drawing.Size(36, 64)
         Me.txt001.TabStop = False
         Me.txt001.Text = "Кате-горія"
         Me.txt001.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt002
         '
-        Me.txt002.Location = New System.Drawing.Point(30, 0)
+        Me.txt002.Location = New System.Drawing.Point(36, 0)
         Me.txt002.Multiline = True
         Me.txt002.Name = "txt002"
         Me.txt002.ReadOnly = True
-        Me.txt002.Size = New System.Drawing.Size(28, 64)
+        Me.txt002.Size = New System.Drawing.Size(34, 64)
         Me.txt002.TabStop = False
         Me.txt002.Text = "Вид права"
         Me.txt002.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt003
         '
-        Me.txt003.Location = New System.Drawing.Point(58, 0)
+        Me.txt003.Location = New System.Drawing.Point(70, 0)
         Me.txt003.Multiline = True
         Me.txt003.Name = "txt003"
         Me.txt003.ReadOnly = True
-        Me.txt003.Size = New System.Drawing.Size(80, 64)
+        Me.txt003.Size = New System.Drawing.Size(74, 64)
         Me.txt003.TabStop = False
         Me.txt003.Text = "Серія та номер документа про право"
         Me.txt003.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt004
         '
-        Me.txt004.Location = New System.Drawing.Point(138, 18)
+        Me.txt004.Location = New System.Drawing.Point(144, 18)
         Me.txt004.Multiline = True
         Me.txt004.Name = "txt004"
         Me.txt004.ReadOnly = True
@@ -354,11 +354,11 @@ Partial Class J06020
         '
         'txt005
         '
-        Me.txt005.Location = New System.Drawing.Point(198, 18)
+        Me.txt005.Location = New System.Drawing.Point(204, 18)
         Me.txt005.Multiline = True
         Me.txt005.Name = "txt005"
         Me.txt005.ReadOnly = True
-        Me.txt005.Size = New System.Drawing.Size(80, 46)
+        Me.txt005.Size = New System.Drawing.Size(74, 46)
         Me.txt005.TabStop = False
         Me.txt005.Text = "Номер"
         Me.txt005.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -369,14 +369,14 @@ Partial Class J06020
         Me.txt006.Multiline = True
         Me.txt006.Name = "txt006"
         Me.txt006.ReadOnly = True
-        Me.txt006.Size = New System.Drawing.Size(165, 64)
+        Me.txt006.Size = New System.Drawing.Size(170, 64)
         Me.txt006.TabStop = False
         Me.txt006.Text = "Кадастровий номер"
         Me.txt006.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt007
         '
-        Me.txt007.Location = New System.Drawing.Point(443, 0)
+        Me.txt007.Location = New System.Drawing.Point(448, 0)
         Me.txt007.Multiline = True
         Me.txt007.Name = "txt007"
         Me.txt007.ReadOnly = True
@@ -387,7 +387,7 @@ Partial Class J06020
         '
         'txt008
         '
-        Me.txt008.Location = New System.Drawing.Point(508, 18)
+        Me.txt008.Location = New System.Drawing.Point(513, 18)
         Me.txt008.Multiline = True
         Me.txt008.Name = "txt008"
         Me.txt008.ReadOnly = True
@@ -398,7 +398,7 @@ Partial Class J06020
         '
         'txt009
         '
-        Me.txt009.Location = New System.Drawing.Point(583, 18)
+        Me.txt009.Location = New System.Drawing.Point(588, 18)
         Me.txt009.Multiline = True
         Me.txt009.Name = "txt009"
         Me.txt009.ReadOnly = True
@@ -409,7 +409,7 @@ Partial Class J06020
         '
         'txt010
         '
-        Me.txt010.Location = New System.Drawing.Point(653, 0)
+        Me.txt010.Location = New System.Drawing.Point(658, 0)
         Me.txt010.Multiline = True
         Me.txt010.Name = "txt010"
         Me.txt010.ReadOnly = True
@@ -420,7 +420,7 @@ Partial Class J06020
         '
         'txt011
         '
-        Me.txt011.Location = New System.Drawing.Point(698, 18)
+        Me.txt011.Location = New System.Drawing.Point(703, 18)
         Me.txt011.Multiline = True
         Me.txt011.Name = "txt011"
         Me.txt011.ReadOnly = True
@@ -431,7 +431,7 @@ Partial Class J06020
         '
         'txt012
         '
-        Me.txt012.Location = New System.Drawing.Point(763, 18)
+        Me.txt012.Location = New System.Drawing.Point(768, 18)
         Me.txt012.Multiline = True
         Me.txt012.Name = "txt012"
         Me.txt012.ReadOnly = True
@@ -442,7 +442,7 @@ Partial Class J06020
         '
         'txt013
         '
-        Me.txt013.Location = New System.Drawing.Point(808, 18)
+        Me.txt013.Location = New System.Drawing.Point(813, 18)
         Me.txt013.Multiline = True
         Me.txt013.Name = "txt013"
         Me.txt013.ReadOnly = True
@@ -453,7 +453,7 @@ Partial Class J06020
         '
         'txt014
         '
-        Me.txt014.Location = New System.Drawing.Point(873, 0)
+        Me.txt014.Location = New System.Drawing.Point(878, 0)
         Me.txt014.Multiline = True
         Me.txt014.Name = "txt014"
         Me.txt014.ReadOnly = True
@@ -464,7 +464,7 @@ Partial Class J06020
         '
         'txtB0
         '
-        Me.txtB0.Location = New System.Drawing.Point(953, 0)
+        Me.txtB0.Location = New System.Drawing.Point(958, 0)
         Me.txtB0.Multiline = True
         Me.txtB0.Name = "txtB0"
         Me.txtB0.ReadOnly = True
@@ -475,18 +475,18 @@ Partial Class J06020
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(138, 0)
+        Me.TextBox5.Location = New System.Drawing.Point(144, 0)
         Me.TextBox5.Multiline = True
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.ReadOnly = True
-        Me.TextBox5.Size = New System.Drawing.Size(140, 18)
+        Me.TextBox5.Size = New System.Drawing.Size(134, 18)
         Me.TextBox5.TabStop = False
         Me.TextBox5.Text = "Державна реєстрація прав"
         Me.TextBox5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(508, 0)
+        Me.TextBox16.Location = New System.Drawing.Point(513, 0)
         Me.TextBox16.Multiline = True
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.ReadOnly = True
@@ -497,7 +497,7 @@ Partial Class J06020
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(698, 0)
+        Me.TextBox19.Location = New System.Drawing.Point(703, 0)
         Me.TextBox19.Multiline = True
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.ReadOnly = True
@@ -532,14 +532,14 @@ Partial Class J06020
         Me.txt101.Multiline = True
         Me.txt101.Name = "txt101"
         Me.txt101.ReadOnly = True
-        Me.txt101.Size = New System.Drawing.Size(30, 64)
+        Me.txt101.Size = New System.Drawing.Size(36, 64)
         Me.txt101.TabStop = False
         Me.txt101.Text = "Кате-горія"
         Me.txt101.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt102
         '
-        Me.txt102.Location = New System.Drawing.Point(30, 0)
+        Me.txt102.Location = New System.Drawing.Point(36, 0)
         Me.txt102.Multiline = True
         Me.txt102.Name = "txt102"
         Me.txt102.ReadOnly = True
@@ -550,11 +550,11 @@ Partial Class J06020
         '
         'txt103
         '
-        Me.txt103.Location = New System.Drawing.Point(90, 0)
+        Me.txt103.Location = New System.Drawing.Point(96, 0)
         Me.txt103.Multiline = True
         Me.txt103.Name = "txt103"
         Me.txt103.ReadOnly = True
-        Me.txt103.Size = New System.Drawing.Size(100, 64)
+        Me.txt103.Size = New System.Drawing.Size(94, 64)
         Me.txt103.TabStop = False
         Me.txt103.Text = "Номер документа"
         Me.txt103.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -587,14 +587,14 @@ Partial Class J06020
         Me.txt106.Multiline = True
         Me.txt106.Name = "txt106"
         Me.txt106.ReadOnly = True
-        Me.txt106.Size = New System.Drawing.Size(165, 64)
+        Me.txt106.Size = New System.Drawing.Size(170, 64)
         Me.txt106.TabStop = False
         Me.txt106.Text = "Кадастровий номер"
         Me.txt106.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt107
         '
-        Me.txt107.Location = New System.Drawing.Point(515, 0)
+        Me.txt107.Location = New System.Drawing.Point(520, 0)
         Me.txt107.Multiline = True
         Me.txt107.Name = "txt107"
         Me.txt107.ReadOnly = True
@@ -605,7 +605,7 @@ Partial Class J06020
         '
         'txt108
         '
-        Me.txt108.Location = New System.Drawing.Point(585, 0)
+        Me.txt108.Location = New System.Drawing.Point(590, 0)
         Me.txt108.Multiline = True
         Me.txt108.Name = "txt108"
         Me.txt108.ReadOnly = True
@@ -616,7 +616,7 @@ Partial Class J06020
         '
         'txt109
         '
-        Me.txt109.Location = New System.Drawing.Point(670, 18)
+        Me.txt109.Location = New System.Drawing.Point(675, 18)
         Me.txt109.Multiline = True
         Me.txt109.Name = "txt109"
         Me.txt109.ReadOnly = True
@@ -627,7 +627,7 @@ Partial Class J06020
         '
         'txt110
         '
-        Me.txt110.Location = New System.Drawing.Point(730, 18)
+        Me.txt110.Location = New System.Drawing.Point(735, 18)
         Me.txt110.Multiline = True
         Me.txt110.Name = "txt110"
         Me.txt110.ReadOnly = True
@@ -638,7 +638,7 @@ Partial Class J06020
         '
         'txtB1
         '
-        Me.txtB1.Location = New System.Drawing.Point(820, 0)
+        Me.txtB1.Location = New System.Drawing.Point(825, 0)
         Me.txtB1.Multiline = True
         Me.txtB1.Name = "txtB1"
         Me.txtB1.ReadOnly = True
@@ -660,7 +660,7 @@ Partial Class J06020
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(670, 0)
+        Me.TextBox10.Location = New System.Drawing.Point(675, 0)
         Me.TextBox10.Multiline = True
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.ReadOnly = True
@@ -685,18 +685,18 @@ Partial Class J06020
         'PanelUT
         '
         Me.PanelUT.Controls.Add(Me.Label13)
-        Me.PanelUT.Location = New System.Drawing.Point(5, 174)
+        Me.PanelUT.Location = New System.Drawing.Point(655, 80)
         Me.PanelUT.Name = "PanelUT"
-        Me.PanelUT.Size = New System.Drawing.Size(1002, 332)
+        Me.PanelUT.Size = New System.Drawing.Size(350, 24)
         Me.PanelUT.Visible = False
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(0, 140)
+        Me.Label13.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Label13.ForeColor = System.Drawing.Color.Red
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(1002, 40)
-        Me.Label13.Text = "Для уточнюючого звіту вкажіть день і місяць, з якого уточнюються дані"
-        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label13.Text = "← вкажіть день і місяць уточнення"
+        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PanelSPR
         '

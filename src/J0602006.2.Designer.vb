@@ -331,25 +331,25 @@ Partial Class J0602006
         Me.txt002.Multiline = True
         Me.txt002.Name = "txt002"
         Me.txt002.ReadOnly = True
-        Me.txt002.Size = New System.Drawing.Size(28, 64)
+        Me.txt002.Size = New System.Drawing.Size(34, 64)
         Me.txt002.TabStop = False
         Me.txt002.Text = "Вид права"
         Me.txt002.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt003
         '
-        Me.txt003.Location = New System.Drawing.Point(73, 0)
+        Me.txt003.Location = New System.Drawing.Point(79, 0)
         Me.txt003.Multiline = True
         Me.txt003.Name = "txt003"
         Me.txt003.ReadOnly = True
-        Me.txt003.Size = New System.Drawing.Size(65, 64)
+        Me.txt003.Size = New System.Drawing.Size(62, 64)
         Me.txt003.TabStop = False
         Me.txt003.Text = "Серія та номер документа"
         Me.txt003.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt004
         '
-        Me.txt004.Location = New System.Drawing.Point(138, 18)
+        Me.txt004.Location = New System.Drawing.Point(141, 18)
         Me.txt004.Multiline = True
         Me.txt004.Name = "txt004"
         Me.txt004.ReadOnly = True
@@ -360,11 +360,11 @@ Partial Class J0602006
         '
         'txt005
         '
-        Me.txt005.Location = New System.Drawing.Point(218, 18)
+        Me.txt005.Location = New System.Drawing.Point(221, 18)
         Me.txt005.Multiline = True
         Me.txt005.Name = "txt005"
         Me.txt005.ReadOnly = True
-        Me.txt005.Size = New System.Drawing.Size(65, 46)
+        Me.txt005.Size = New System.Drawing.Size(62, 46)
         Me.txt005.TabStop = False
         Me.txt005.Text = "Номер"
         Me.txt005.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -375,14 +375,14 @@ Partial Class J0602006
         Me.txt006.Multiline = True
         Me.txt006.Name = "txt006"
         Me.txt006.ReadOnly = True
-        Me.txt006.Size = New System.Drawing.Size(165, 64)
+        Me.txt006.Size = New System.Drawing.Size(170, 64)
         Me.txt006.TabStop = False
         Me.txt006.Text = "Кадастровий номер"
         Me.txt006.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt007
         '
-        Me.txt007.Location = New System.Drawing.Point(448, 18)
+        Me.txt007.Location = New System.Drawing.Point(453, 18)
         Me.txt007.Multiline = True
         Me.txt007.Name = "txt007"
         Me.txt007.ReadOnly = True
@@ -393,7 +393,7 @@ Partial Class J0602006
         '
         'txt008
         '
-        Me.txt008.Location = New System.Drawing.Point(506, 18)
+        Me.txt008.Location = New System.Drawing.Point(511, 18)
         Me.txt008.Multiline = True
         Me.txt008.Name = "txt008"
         Me.txt008.ReadOnly = True
@@ -404,7 +404,7 @@ Partial Class J0602006
         '
         'txt009
         '
-        Me.txt009.Location = New System.Drawing.Point(566, 18)
+        Me.txt009.Location = New System.Drawing.Point(571, 18)
         Me.txt009.Multiline = True
         Me.txt009.Name = "txt009"
         Me.txt009.ReadOnly = True
@@ -415,7 +415,7 @@ Partial Class J0602006
         '
         'txt010
         '
-        Me.txt010.Location = New System.Drawing.Point(631, 18)
+        Me.txt010.Location = New System.Drawing.Point(636, 18)
         Me.txt010.Multiline = True
         Me.txt010.Name = "txt010"
         Me.txt010.ReadOnly = True
@@ -426,7 +426,7 @@ Partial Class J0602006
         '
         'txt011
         '
-        Me.txt011.Location = New System.Drawing.Point(691, 0)
+        Me.txt011.Location = New System.Drawing.Point(696, 0)
         Me.txt011.Multiline = True
         Me.txt011.Name = "txt011"
         Me.txt011.ReadOnly = True
@@ -437,7 +437,7 @@ Partial Class J0602006
         '
         'txt012
         '
-        Me.txt012.Location = New System.Drawing.Point(751, 18)
+        Me.txt012.Location = New System.Drawing.Point(756, 18)
         Me.txt012.Multiline = True
         Me.txt012.Name = "txt012"
         Me.txt012.ReadOnly = True
@@ -448,18 +448,18 @@ Partial Class J0602006
         '
         'txt013
         '
-        Me.txt013.Location = New System.Drawing.Point(813, 18)
+        Me.txt013.Location = New System.Drawing.Point(818, 18)
         Me.txt013.Multiline = True
         Me.txt013.Name = "txt013"
         Me.txt013.ReadOnly = True
-        Me.txt013.Size = New System.Drawing.Size(36, 46)
+        Me.txt013.Size = New System.Drawing.Size(33, 46)
         Me.txt013.TabStop = False
         Me.txt013.Text = "%"
         Me.txt013.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt014
         '
-        Me.txt014.Location = New System.Drawing.Point(849, 18)
+        Me.txt014.Location = New System.Drawing.Point(851, 18)
         Me.txt014.Multiline = True
         Me.txt014.Name = "txt014"
         Me.txt014.ReadOnly = True
@@ -470,7 +470,7 @@ Partial Class J0602006
         '
         'txt015
         '
-        Me.txt015.Location = New System.Drawing.Point(907, 0)
+        Me.txt015.Location = New System.Drawing.Point(909, 0)
         Me.txt015.Multiline = True
         Me.txt015.Name = "txt015"
         Me.txt015.ReadOnly = True
@@ -481,7 +481,7 @@ Partial Class J0602006
         '
         'txtB0
         '
-        Me.txtB0.Location = New System.Drawing.Point(977, 0)
+        Me.txtB0.Location = New System.Drawing.Point(979, 0)
         Me.txtB0.Multiline = True
         Me.txtB0.Name = "txtB0"
         Me.txtB0.ReadOnly = True
@@ -492,18 +492,18 @@ Partial Class J0602006
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(138, 0)
+        Me.TextBox5.Location = New System.Drawing.Point(141, 0)
         Me.TextBox5.Multiline = True
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.ReadOnly = True
-        Me.TextBox5.Size = New System.Drawing.Size(145, 18)
+        Me.TextBox5.Size = New System.Drawing.Size(142, 18)
         Me.TextBox5.TabStop = False
         Me.TextBox5.Text = "Державна реєстрація прав"
         Me.TextBox5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox31
         '
-        Me.TextBox31.Location = New System.Drawing.Point(448, 0)
+        Me.TextBox31.Location = New System.Drawing.Point(453, 0)
         Me.TextBox31.Multiline = True
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.ReadOnly = True
@@ -514,7 +514,7 @@ Partial Class J0602006
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(566, 0)
+        Me.TextBox16.Location = New System.Drawing.Point(571, 0)
         Me.TextBox16.Multiline = True
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.ReadOnly = True
@@ -525,11 +525,11 @@ Partial Class J0602006
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(751, 0)
+        Me.TextBox19.Location = New System.Drawing.Point(756, 0)
         Me.TextBox19.Multiline = True
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.ReadOnly = True
-        Me.TextBox19.Size = New System.Drawing.Size(156, 18)
+        Me.TextBox19.Size = New System.Drawing.Size(153, 18)
         Me.TextBox19.TabStop = False
         Me.TextBox19.Text = "Пільга"
         Me.TextBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -617,14 +617,14 @@ Partial Class J0602006
         Me.txt106.Multiline = True
         Me.txt106.Name = "txt106"
         Me.txt106.ReadOnly = True
-        Me.txt106.Size = New System.Drawing.Size(165, 64)
+        Me.txt106.Size = New System.Drawing.Size(170, 64)
         Me.txt106.TabStop = False
         Me.txt106.Text = "Кадастровий номер"
         Me.txt106.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt107
         '
-        Me.txt107.Location = New System.Drawing.Point(550, 18)
+        Me.txt107.Location = New System.Drawing.Point(555, 18)
         Me.txt107.Multiline = True
         Me.txt107.Name = "txt107"
         Me.txt107.ReadOnly = True
@@ -635,7 +635,7 @@ Partial Class J0602006
         '
         'txt108
         '
-        Me.txt108.Location = New System.Drawing.Point(615, 18)
+        Me.txt108.Location = New System.Drawing.Point(620, 18)
         Me.txt108.Multiline = True
         Me.txt108.Name = "txt108"
         Me.txt108.ReadOnly = True
@@ -646,7 +646,7 @@ Partial Class J0602006
         '
         'txt109
         '
-        Me.txt109.Location = New System.Drawing.Point(685, 0)
+        Me.txt109.Location = New System.Drawing.Point(690, 0)
         Me.txt109.Multiline = True
         Me.txt109.Name = "txt109"
         Me.txt109.ReadOnly = True
@@ -657,7 +657,7 @@ Partial Class J0602006
         '
         'txt110
         '
-        Me.txt110.Location = New System.Drawing.Point(765, 18)
+        Me.txt110.Location = New System.Drawing.Point(770, 18)
         Me.txt110.Multiline = True
         Me.txt110.Name = "txt110"
         Me.txt110.ReadOnly = True
@@ -668,7 +668,7 @@ Partial Class J0602006
         '
         'txt111
         '
-        Me.txt111.Location = New System.Drawing.Point(835, 18)
+        Me.txt111.Location = New System.Drawing.Point(840, 18)
         Me.txt111.Multiline = True
         Me.txt111.Name = "txt111"
         Me.txt111.ReadOnly = True
@@ -679,7 +679,7 @@ Partial Class J0602006
         '
         'txtB1
         '
-        Me.txtB1.Location = New System.Drawing.Point(925, 0)
+        Me.txtB1.Location = New System.Drawing.Point(930, 0)
         Me.txtB1.Multiline = True
         Me.txtB1.Name = "txtB1"
         Me.txtB1.ReadOnly = True
@@ -701,7 +701,7 @@ Partial Class J0602006
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(550, 0)
+        Me.TextBox32.Location = New System.Drawing.Point(555, 0)
         Me.TextBox32.Multiline = True
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.ReadOnly = True
@@ -712,7 +712,7 @@ Partial Class J0602006
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(765, 0)
+        Me.TextBox10.Location = New System.Drawing.Point(770, 0)
         Me.TextBox10.Multiline = True
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.ReadOnly = True
@@ -737,18 +737,18 @@ Partial Class J0602006
         'PanelUT
         '
         Me.PanelUT.Controls.Add(Me.Label13)
-        Me.PanelUT.Location = New System.Drawing.Point(5, 174)
+        Me.PanelUT.Location = New System.Drawing.Point(655, 80)
         Me.PanelUT.Name = "PanelUT"
-        Me.PanelUT.Size = New System.Drawing.Size(1002, 332)
+        Me.PanelUT.Size = New System.Drawing.Size(350, 24)
         Me.PanelUT.Visible = False
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(0, 140)
+        Me.Label13.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Label13.ForeColor = System.Drawing.Color.Red
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(1002, 40)
-        Me.Label13.Text = "Для уточнюючого звіту вкажіть день і місяць, з якого уточнюються дані"
-        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label13.Text = "← вкажіть день і місяць уточнення"
+        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PanelSPR
         '
