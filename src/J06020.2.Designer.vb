@@ -314,25 +314,25 @@ Partial Class J06020
         Me.txt001.Multiline = True
         Me.txt001.Name = "txt001"
         Me.txt001.ReadOnly = True
-        Me.txt001.Size = New System.Drawing.Size(36, 64)
+        Me.txt001.Size = New System.Drawing.Size(38, 64)
         Me.txt001.TabStop = False
-        Me.txt001.Text = "Кате-горія"
+        Me.txt001.Text = "Кате- горія"
         Me.txt001.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt002
         '
-        Me.txt002.Location = New System.Drawing.Point(36, 0)
+        Me.txt002.Location = New System.Drawing.Point(38, 0)
         Me.txt002.Multiline = True
         Me.txt002.Name = "txt002"
         Me.txt002.ReadOnly = True
-        Me.txt002.Size = New System.Drawing.Size(34, 64)
+        Me.txt002.Size = New System.Drawing.Size(38, 64)
         Me.txt002.TabStop = False
         Me.txt002.Text = "Вид права"
         Me.txt002.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt003
         '
-        Me.txt003.Location = New System.Drawing.Point(70, 0)
+        Me.txt003.Location = New System.Drawing.Point(76, 0)
         Me.txt003.Multiline = True
         Me.txt003.Name = "txt003"
         Me.txt003.ReadOnly = True
@@ -343,7 +343,7 @@ Partial Class J06020
         '
         'txt004
         '
-        Me.txt004.Location = New System.Drawing.Point(144, 18)
+        Me.txt004.Location = New System.Drawing.Point(150, 18)
         Me.txt004.Multiline = True
         Me.txt004.Name = "txt004"
         Me.txt004.ReadOnly = True
@@ -354,7 +354,7 @@ Partial Class J06020
         '
         'txt005
         '
-        Me.txt005.Location = New System.Drawing.Point(204, 18)
+        Me.txt005.Location = New System.Drawing.Point(210, 18)
         Me.txt005.Multiline = True
         Me.txt005.Name = "txt005"
         Me.txt005.ReadOnly = True
@@ -365,7 +365,7 @@ Partial Class J06020
         '
         'txt006
         '
-        Me.txt006.Location = New System.Drawing.Point(278, 0)
+        Me.txt006.Location = New System.Drawing.Point(284, 0)
         Me.txt006.Multiline = True
         Me.txt006.Name = "txt006"
         Me.txt006.ReadOnly = True
@@ -376,7 +376,7 @@ Partial Class J06020
         '
         'txt007
         '
-        Me.txt007.Location = New System.Drawing.Point(448, 0)
+        Me.txt007.Location = New System.Drawing.Point(454, 0)
         Me.txt007.Multiline = True
         Me.txt007.Name = "txt007"
         Me.txt007.ReadOnly = True
@@ -387,7 +387,7 @@ Partial Class J06020
         '
         'txt008
         '
-        Me.txt008.Location = New System.Drawing.Point(513, 18)
+        Me.txt008.Location = New System.Drawing.Point(519, 18)
         Me.txt008.Multiline = True
         Me.txt008.Name = "txt008"
         Me.txt008.ReadOnly = True
@@ -398,7 +398,7 @@ Partial Class J06020
         '
         'txt009
         '
-        Me.txt009.Location = New System.Drawing.Point(588, 18)
+        Me.txt009.Location = New System.Drawing.Point(594, 18)
         Me.txt009.Multiline = True
         Me.txt009.Name = "txt009"
         Me.txt009.ReadOnly = True
@@ -409,7 +409,7 @@ Partial Class J06020
         '
         'txt010
         '
-        Me.txt010.Location = New System.Drawing.Point(658, 0)
+        Me.txt010.Location = New System.Drawing.Point(664, 0)
         Me.txt010.Multiline = True
         Me.txt010.Name = "txt010"
         Me.txt010.ReadOnly = True
@@ -420,7 +420,7 @@ Partial Class J06020
         '
         'txt011
         '
-        Me.txt011.Location = New System.Drawing.Point(703, 18)
+        Me.txt011.Location = New System.Drawing.Point(709, 18)
         Me.txt011.Multiline = True
         Me.txt011.Name = "txt011"
         Me.txt011.ReadOnly = True
@@ -431,7 +431,7 @@ Partial Class J06020
         '
         'txt012
         '
-        Me.txt012.Location = New System.Drawing.Point(768, 18)
+        Me.txt012.Location = New System.Drawing.Point(774, 18)
         Me.txt012.Multiline = True
         Me.txt012.Name = "txt012"
         Me.txt012.ReadOnly = True
@@ -442,7 +442,7 @@ Partial Class J06020
         '
         'txt013
         '
-        Me.txt013.Location = New System.Drawing.Point(813, 18)
+        Me.txt013.Location = New System.Drawing.Point(819, 18)
         Me.txt013.Multiline = True
         Me.txt013.Name = "txt013"
         Me.txt013.ReadOnly = True
@@ -453,7 +453,7 @@ Partial Class J06020
         '
         'txt014
         '
-        Me.txt014.Location = New System.Drawing.Point(878, 0)
+        Me.txt014.Location = New System.Drawing.Point(884, 0)
         Me.txt014.Multiline = True
         Me.txt014.Name = "txt014"
         Me.txt014.ReadOnly = True
@@ -464,7 +464,7 @@ Partial Class J06020
         '
         'txtB0
         '
-        Me.txtB0.Location = New System.Drawing.Point(958, 0)
+        Me.txtB0.Location = New System.Drawing.Point(964, 0)
         Me.txtB0.Multiline = True
         Me.txtB0.Name = "txtB0"
         Me.txtB0.ReadOnly = True
@@ -475,7 +475,7 @@ Partial Class J06020
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(144, 0)
+        Me.TextBox5.Location = New System.Drawing.Point(150, 0)
         Me.TextBox5.Multiline = True
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.ReadOnly = True
@@ -486,7 +486,7 @@ Partial Class J06020
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(513, 0)
+        Me.TextBox16.Location = New System.Drawing.Point(519, 0)
         Me.TextBox16.Multiline = True
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.ReadOnly = True
@@ -497,7 +497,7 @@ Partial Class J06020
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(703, 0)
+        Me.TextBox19.Location = New System.Drawing.Point(709, 0)
         Me.TextBox19.Multiline = True
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.ReadOnly = True
@@ -532,14 +532,14 @@ Partial Class J06020
         Me.txt101.Multiline = True
         Me.txt101.Name = "txt101"
         Me.txt101.ReadOnly = True
-        Me.txt101.Size = New System.Drawing.Size(36, 64)
+        Me.txt101.Size = New System.Drawing.Size(38, 64)
         Me.txt101.TabStop = False
-        Me.txt101.Text = "Кате-горія"
+        Me.txt101.Text = "Кате- горія"
         Me.txt101.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt102
         '
-        Me.txt102.Location = New System.Drawing.Point(36, 0)
+        Me.txt102.Location = New System.Drawing.Point(38, 0)
         Me.txt102.Multiline = True
         Me.txt102.Name = "txt102"
         Me.txt102.ReadOnly = True
@@ -550,7 +550,7 @@ Partial Class J06020
         '
         'txt103
         '
-        Me.txt103.Location = New System.Drawing.Point(96, 0)
+        Me.txt103.Location = New System.Drawing.Point(98, 0)
         Me.txt103.Multiline = True
         Me.txt103.Name = "txt103"
         Me.txt103.ReadOnly = True
@@ -561,7 +561,7 @@ Partial Class J06020
         '
         'txt104
         '
-        Me.txt104.Location = New System.Drawing.Point(190, 18)
+        Me.txt104.Location = New System.Drawing.Point(192, 18)
         Me.txt104.Multiline = True
         Me.txt104.Name = "txt104"
         Me.txt104.ReadOnly = True
@@ -572,7 +572,7 @@ Partial Class J06020
         '
         'txt105
         '
-        Me.txt105.Location = New System.Drawing.Point(250, 18)
+        Me.txt105.Location = New System.Drawing.Point(252, 18)
         Me.txt105.Multiline = True
         Me.txt105.Name = "txt105"
         Me.txt105.ReadOnly = True
@@ -583,7 +583,7 @@ Partial Class J06020
         '
         'txt106
         '
-        Me.txt106.Location = New System.Drawing.Point(350, 0)
+        Me.txt106.Location = New System.Drawing.Point(352, 0)
         Me.txt106.Multiline = True
         Me.txt106.Name = "txt106"
         Me.txt106.ReadOnly = True
@@ -594,7 +594,7 @@ Partial Class J06020
         '
         'txt107
         '
-        Me.txt107.Location = New System.Drawing.Point(520, 0)
+        Me.txt107.Location = New System.Drawing.Point(522, 0)
         Me.txt107.Multiline = True
         Me.txt107.Name = "txt107"
         Me.txt107.ReadOnly = True
@@ -605,7 +605,7 @@ Partial Class J06020
         '
         'txt108
         '
-        Me.txt108.Location = New System.Drawing.Point(590, 0)
+        Me.txt108.Location = New System.Drawing.Point(592, 0)
         Me.txt108.Multiline = True
         Me.txt108.Name = "txt108"
         Me.txt108.ReadOnly = True
@@ -616,7 +616,7 @@ Partial Class J06020
         '
         'txt109
         '
-        Me.txt109.Location = New System.Drawing.Point(675, 18)
+        Me.txt109.Location = New System.Drawing.Point(677, 18)
         Me.txt109.Multiline = True
         Me.txt109.Name = "txt109"
         Me.txt109.ReadOnly = True
@@ -627,7 +627,7 @@ Partial Class J06020
         '
         'txt110
         '
-        Me.txt110.Location = New System.Drawing.Point(735, 18)
+        Me.txt110.Location = New System.Drawing.Point(737, 18)
         Me.txt110.Multiline = True
         Me.txt110.Name = "txt110"
         Me.txt110.ReadOnly = True
@@ -638,7 +638,7 @@ Partial Class J06020
         '
         'txtB1
         '
-        Me.txtB1.Location = New System.Drawing.Point(825, 0)
+        Me.txtB1.Location = New System.Drawing.Point(827, 0)
         Me.txtB1.Multiline = True
         Me.txtB1.Name = "txtB1"
         Me.txtB1.ReadOnly = True
@@ -649,7 +649,7 @@ Partial Class J06020
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(190, 0)
+        Me.TextBox7.Location = New System.Drawing.Point(192, 0)
         Me.TextBox7.Multiline = True
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.ReadOnly = True
@@ -660,7 +660,7 @@ Partial Class J06020
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(675, 0)
+        Me.TextBox10.Location = New System.Drawing.Point(677, 0)
         Me.TextBox10.Multiline = True
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.ReadOnly = True

@@ -320,25 +320,25 @@ Partial Class J0602006
         Me.txt001.Multiline = True
         Me.txt001.Name = "txt001"
         Me.txt001.ReadOnly = True
-        Me.txt001.Size = New System.Drawing.Size(45, 64)
+        Me.txt001.Size = New System.Drawing.Size(50, 64)
         Me.txt001.TabStop = False
-        Me.txt001.Text = "Кате-горія"
+        Me.txt001.Text = "Кате- горія"
         Me.txt001.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt002
         '
-        Me.txt002.Location = New System.Drawing.Point(45, 0)
+        Me.txt002.Location = New System.Drawing.Point(50, 0)
         Me.txt002.Multiline = True
         Me.txt002.Name = "txt002"
         Me.txt002.ReadOnly = True
-        Me.txt002.Size = New System.Drawing.Size(34, 64)
+        Me.txt002.Size = New System.Drawing.Size(38, 64)
         Me.txt002.TabStop = False
         Me.txt002.Text = "Вид права"
         Me.txt002.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt003
         '
-        Me.txt003.Location = New System.Drawing.Point(79, 0)
+        Me.txt003.Location = New System.Drawing.Point(88, 0)
         Me.txt003.Multiline = True
         Me.txt003.Name = "txt003"
         Me.txt003.ReadOnly = True
@@ -349,7 +349,7 @@ Partial Class J0602006
         '
         'txt004
         '
-        Me.txt004.Location = New System.Drawing.Point(141, 18)
+        Me.txt004.Location = New System.Drawing.Point(150, 18)
         Me.txt004.Multiline = True
         Me.txt004.Name = "txt004"
         Me.txt004.ReadOnly = True
@@ -360,7 +360,7 @@ Partial Class J0602006
         '
         'txt005
         '
-        Me.txt005.Location = New System.Drawing.Point(221, 18)
+        Me.txt005.Location = New System.Drawing.Point(230, 18)
         Me.txt005.Multiline = True
         Me.txt005.Name = "txt005"
         Me.txt005.ReadOnly = True
@@ -371,7 +371,7 @@ Partial Class J0602006
         '
         'txt006
         '
-        Me.txt006.Location = New System.Drawing.Point(283, 0)
+        Me.txt006.Location = New System.Drawing.Point(292, 0)
         Me.txt006.Multiline = True
         Me.txt006.Name = "txt006"
         Me.txt006.ReadOnly = True
@@ -382,7 +382,7 @@ Partial Class J0602006
         '
         'txt007
         '
-        Me.txt007.Location = New System.Drawing.Point(453, 18)
+        Me.txt007.Location = New System.Drawing.Point(462, 18)
         Me.txt007.Multiline = True
         Me.txt007.Name = "txt007"
         Me.txt007.ReadOnly = True
@@ -393,7 +393,7 @@ Partial Class J0602006
         '
         'txt008
         '
-        Me.txt008.Location = New System.Drawing.Point(511, 18)
+        Me.txt008.Location = New System.Drawing.Point(520, 18)
         Me.txt008.Multiline = True
         Me.txt008.Name = "txt008"
         Me.txt008.ReadOnly = True
@@ -404,7 +404,7 @@ Partial Class J0602006
         '
         'txt009
         '
-        Me.txt009.Location = New System.Drawing.Point(571, 18)
+        Me.txt009.Location = New System.Drawing.Point(580, 18)
         Me.txt009.Multiline = True
         Me.txt009.Name = "txt009"
         Me.txt009.ReadOnly = True
@@ -415,7 +415,7 @@ Partial Class J0602006
         '
         'txt010
         '
-        Me.txt010.Location = New System.Drawing.Point(636, 18)
+        Me.txt010.Location = New System.Drawing.Point(645, 18)
         Me.txt010.Multiline = True
         Me.txt010.Name = "txt010"
         Me.txt010.ReadOnly = True
@@ -426,7 +426,7 @@ Partial Class J0602006
         '
         'txt011
         '
-        Me.txt011.Location = New System.Drawing.Point(696, 0)
+        Me.txt011.Location = New System.Drawing.Point(705, 0)
         Me.txt011.Multiline = True
         Me.txt011.Name = "txt011"
         Me.txt011.ReadOnly = True
@@ -437,18 +437,18 @@ Partial Class J0602006
         '
         'txt012
         '
-        Me.txt012.Location = New System.Drawing.Point(756, 18)
+        Me.txt012.Location = New System.Drawing.Point(765, 18)
         Me.txt012.Multiline = True
         Me.txt012.Name = "txt012"
         Me.txt012.ReadOnly = True
-        Me.txt012.Size = New System.Drawing.Size(62, 46)
+        Me.txt012.Size = New System.Drawing.Size(60, 46)
         Me.txt012.TabStop = False
         Me.txt012.Text = "Код"
         Me.txt012.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt013
         '
-        Me.txt013.Location = New System.Drawing.Point(818, 18)
+        Me.txt013.Location = New System.Drawing.Point(825, 18)
         Me.txt013.Multiline = True
         Me.txt013.Name = "txt013"
         Me.txt013.ReadOnly = True
@@ -459,29 +459,29 @@ Partial Class J0602006
         '
         'txt014
         '
-        Me.txt014.Location = New System.Drawing.Point(851, 18)
+        Me.txt014.Location = New System.Drawing.Point(858, 18)
         Me.txt014.Multiline = True
         Me.txt014.Name = "txt014"
         Me.txt014.ReadOnly = True
-        Me.txt014.Size = New System.Drawing.Size(58, 46)
+        Me.txt014.Size = New System.Drawing.Size(55, 46)
         Me.txt014.TabStop = False
         Me.txt014.Text = "Сума"
         Me.txt014.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt015
         '
-        Me.txt015.Location = New System.Drawing.Point(909, 0)
+        Me.txt015.Location = New System.Drawing.Point(913, 0)
         Me.txt015.Multiline = True
         Me.txt015.Name = "txt015"
         Me.txt015.ReadOnly = True
-        Me.txt015.Size = New System.Drawing.Size(70, 64)
+        Me.txt015.Size = New System.Drawing.Size(65, 64)
         Me.txt015.TabStop = False
         Me.txt015.Text = "Річна сума податку"
         Me.txt015.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txtB0
         '
-        Me.txtB0.Location = New System.Drawing.Point(979, 0)
+        Me.txtB0.Location = New System.Drawing.Point(978, 0)
         Me.txtB0.Multiline = True
         Me.txtB0.Name = "txtB0"
         Me.txtB0.ReadOnly = True
@@ -492,7 +492,7 @@ Partial Class J0602006
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(141, 0)
+        Me.TextBox5.Location = New System.Drawing.Point(150, 0)
         Me.TextBox5.Multiline = True
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.ReadOnly = True
@@ -503,7 +503,7 @@ Partial Class J0602006
         '
         'TextBox31
         '
-        Me.TextBox31.Location = New System.Drawing.Point(453, 0)
+        Me.TextBox31.Location = New System.Drawing.Point(462, 0)
         Me.TextBox31.Multiline = True
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.ReadOnly = True
@@ -514,7 +514,7 @@ Partial Class J0602006
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(571, 0)
+        Me.TextBox16.Location = New System.Drawing.Point(580, 0)
         Me.TextBox16.Multiline = True
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.ReadOnly = True
@@ -525,11 +525,11 @@ Partial Class J0602006
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(756, 0)
+        Me.TextBox19.Location = New System.Drawing.Point(765, 0)
         Me.TextBox19.Multiline = True
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.ReadOnly = True
-        Me.TextBox19.Size = New System.Drawing.Size(153, 18)
+        Me.TextBox19.Size = New System.Drawing.Size(148, 18)
         Me.TextBox19.TabStop = False
         Me.TextBox19.Text = "Пільга"
         Me.TextBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -562,14 +562,14 @@ Partial Class J0602006
         Me.txt101.Multiline = True
         Me.txt101.Name = "txt101"
         Me.txt101.ReadOnly = True
-        Me.txt101.Size = New System.Drawing.Size(45, 64)
+        Me.txt101.Size = New System.Drawing.Size(50, 64)
         Me.txt101.TabStop = False
-        Me.txt101.Text = "Кате-горія"
+        Me.txt101.Text = "Кате- горія"
         Me.txt101.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt102
         '
-        Me.txt102.Location = New System.Drawing.Point(45, 0)
+        Me.txt102.Location = New System.Drawing.Point(50, 0)
         Me.txt102.Multiline = True
         Me.txt102.Name = "txt102"
         Me.txt102.ReadOnly = True
@@ -580,7 +580,7 @@ Partial Class J0602006
         '
         'txt103
         '
-        Me.txt103.Location = New System.Drawing.Point(125, 0)
+        Me.txt103.Location = New System.Drawing.Point(130, 0)
         Me.txt103.Multiline = True
         Me.txt103.Name = "txt103"
         Me.txt103.ReadOnly = True
@@ -591,7 +591,7 @@ Partial Class J0602006
         '
         'txt104
         '
-        Me.txt104.Location = New System.Drawing.Point(215, 18)
+        Me.txt104.Location = New System.Drawing.Point(220, 18)
         Me.txt104.Multiline = True
         Me.txt104.Name = "txt104"
         Me.txt104.ReadOnly = True
@@ -602,7 +602,7 @@ Partial Class J0602006
         '
         'txt105
         '
-        Me.txt105.Location = New System.Drawing.Point(295, 18)
+        Me.txt105.Location = New System.Drawing.Point(300, 18)
         Me.txt105.Multiline = True
         Me.txt105.Name = "txt105"
         Me.txt105.ReadOnly = True
@@ -613,7 +613,7 @@ Partial Class J0602006
         '
         'txt106
         '
-        Me.txt106.Location = New System.Drawing.Point(385, 0)
+        Me.txt106.Location = New System.Drawing.Point(390, 0)
         Me.txt106.Multiline = True
         Me.txt106.Name = "txt106"
         Me.txt106.ReadOnly = True
@@ -624,7 +624,7 @@ Partial Class J0602006
         '
         'txt107
         '
-        Me.txt107.Location = New System.Drawing.Point(555, 18)
+        Me.txt107.Location = New System.Drawing.Point(560, 18)
         Me.txt107.Multiline = True
         Me.txt107.Name = "txt107"
         Me.txt107.ReadOnly = True
@@ -635,7 +635,7 @@ Partial Class J0602006
         '
         'txt108
         '
-        Me.txt108.Location = New System.Drawing.Point(620, 18)
+        Me.txt108.Location = New System.Drawing.Point(625, 18)
         Me.txt108.Multiline = True
         Me.txt108.Name = "txt108"
         Me.txt108.ReadOnly = True
@@ -646,7 +646,7 @@ Partial Class J0602006
         '
         'txt109
         '
-        Me.txt109.Location = New System.Drawing.Point(690, 0)
+        Me.txt109.Location = New System.Drawing.Point(695, 0)
         Me.txt109.Multiline = True
         Me.txt109.Name = "txt109"
         Me.txt109.ReadOnly = True
@@ -657,7 +657,7 @@ Partial Class J0602006
         '
         'txt110
         '
-        Me.txt110.Location = New System.Drawing.Point(770, 18)
+        Me.txt110.Location = New System.Drawing.Point(775, 18)
         Me.txt110.Multiline = True
         Me.txt110.Name = "txt110"
         Me.txt110.ReadOnly = True
@@ -668,7 +668,7 @@ Partial Class J0602006
         '
         'txt111
         '
-        Me.txt111.Location = New System.Drawing.Point(840, 18)
+        Me.txt111.Location = New System.Drawing.Point(845, 18)
         Me.txt111.Multiline = True
         Me.txt111.Name = "txt111"
         Me.txt111.ReadOnly = True
@@ -679,7 +679,7 @@ Partial Class J0602006
         '
         'txtB1
         '
-        Me.txtB1.Location = New System.Drawing.Point(930, 0)
+        Me.txtB1.Location = New System.Drawing.Point(935, 0)
         Me.txtB1.Multiline = True
         Me.txtB1.Name = "txtB1"
         Me.txtB1.ReadOnly = True
@@ -690,7 +690,7 @@ Partial Class J0602006
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(215, 0)
+        Me.TextBox7.Location = New System.Drawing.Point(220, 0)
         Me.TextBox7.Multiline = True
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.ReadOnly = True
@@ -701,7 +701,7 @@ Partial Class J0602006
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(555, 0)
+        Me.TextBox32.Location = New System.Drawing.Point(560, 0)
         Me.TextBox32.Multiline = True
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.ReadOnly = True
@@ -712,7 +712,7 @@ Partial Class J0602006
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(770, 0)
+        Me.TextBox10.Location = New System.Drawing.Point(775, 0)
         Me.TextBox10.Multiline = True
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.ReadOnly = True

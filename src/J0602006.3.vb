@@ -204,7 +204,7 @@ Partial Public Class J0602006
     '----------------ТИП ПЕРЕДАТИ БЕЗ ЗНАЧЕННЯ ПОЛЯ РЯДКА. ЛИШЕ ЛІВЕ РОЗТАШУВАННЯ------------------
     Sub CrTB(ByRef i As Integer, ByRef j As Integer, ByRef l As Integer, ByRef w As Integer)
         Dim tb As New TextBox With {
-                                       .Top = (i - 1) Mod 15 * 22 * Siz,
+                                       .Top = ((i - 1) Mod 15) * 22 * Siz,
                                        .TextAlign = IIf(j = 1 Or j = 2, HorizontalAlignment.Center, HorizontalAlignment.Right),
                                        .Left = l,
                                        .Width = w,
@@ -223,7 +223,7 @@ Partial Public Class J0602006
 
     Sub CrBtn(ByRef i As Integer, ByRef j As Integer, ByRef l As Integer, ByRef w As Integer)
         Dim bt As New Button With {
-                                       .Top = (i - 1) Mod 15 * 22 * Siz,
+                                       .Top = ((i - 1) Mod 15) * 22 * Siz,
                                        .Left = l,
                                        .Width = w,
                                        .Height = 24 * Siz,
