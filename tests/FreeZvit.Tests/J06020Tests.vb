@@ -3,11 +3,11 @@
 Public Class J06020Tests
     Private Const Cad As String = "5310100000:01:001:0001"
 
-    ''' <summary>A fresh database and profile; the report of type typ for year yr (Form2's "Рік").</summary>
-    Private Shared Function Open(ByVal typ As Integer, ByVal yr As Integer, ByVal work As Date, Optional ByVal fresh As Boolean = True) As Form
+    ''' <summary>A fresh database and profile (unless fresh is False) and a new report; period 1 is the year.</summary>
+    Private Shared Function Open(ByVal typ As Integer, ByVal yr As Integer, ByVal work As Date, Optional ByVal fresh As Boolean = True, Optional ByVal period As Integer = 1) As Form
         If fresh Then TestDb.Reset() : TestDb.AddProfile("34567890")
         Siz = 1 ' as Splash sets it for a 96 dpi screen
-        Return TestDb.OpenReport("34567890", 8, typ, yr, 1, work)
+        Return TestDb.OpenReport("34567890", 8, typ, yr, period, work)
     End Function
 
     ''' <summary>Types the values into row r's cells from column 1 on ("" leaves a cell), as a user does.</summary>
@@ -22,6 +22,14 @@ Public Class J06020Tests
         tb.Focus() : Application.DoEvents()
         tb.Text = v : f.txt_KeyDown(tb, New KeyEventArgs(Keys.D0))
         CType(f, Form).Controls("NumSheet").Focus() : Application.DoEvents()
+    End Sub
+
+    ''' <summary>Focuses row r's cell c and double-clicks item i of the pick list it opens.</summary>
+    Private Shared Sub Pick(ByVal f As Object, ByVal r As Integer, ByVal c As Integer, ByVal i As Integer)
+        CType(f.vPanel(r \ 1500).Controls(CStr(r * 100 + c)), Control).Focus() : Application.DoEvents()
+        Dim lst As ListBox = CType(f, Form).Controls("PanelSPR").Controls("lstSPR")
+        lst.SelectedIndex = i
+        GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lst, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
     End Sub
 
     ''' <summary>
@@ -67,7 +75,12 @@ Public Class J06020Tests
         Assert.Equal("Оберіть тип звіту:", FreeZvit.My.MyProject.Forms.Dialog1.Label1.Text)
         Assert.Equal("5310100000", f.txtKOATUU.Text)
         Assert.Equal({"1601", "1601"}, f.cmbDPI.Items.Cast(Of String)())
-        Row(f, 1, "01", "1", "", "", "", Cad, "2", "1000", "", "1")
+        Pick(f, 1, 1, 0)
+        Assert.Equal("01", f.Pole(1, 1))
+        Pick(f, 1, 2, 2)
+        Assert.Equal(3, f.lstSPR.Items.Count)
+        Assert.Equal(3D, num(f.Pole(1, 2)))
+        Row(f, 1, "", "", "", "", "", Cad, "2", "1000", "", "1")
         Assert.Equal("20,00", f.Pole(1, 14))
         Assert.Equal("20,00", f.txt3000.Text)
         Assert.Equal("1,67", f.txt3001.Text)
@@ -212,11 +225,25 @@ Public Class J06020Tests
         Assert.Equal("Вкажіть площу в гектарах або в кв.метрах", f.Errors(107))
         Row(f, 1, "", "", "", "", "", "", "", "500", "100", "", "1")
         Assert.Equal("500,00", f.Pole(1, 15))
-        Cell(f, 1, 12, "")
+        Pick(f, 1, 12, 0)
         Assert.Equal("Довідник пільг", f.lblSPR.Text)
-        Assert.StartsWith("18010501 - ", f.lstSPR.Items(0))
+        Assert.Equal("18010501", f.Pole(1, 12))
         f.txtKOATUU.Text = "5310100012"
         Assert.Equal("Перевірте КОАТУУ, можливо потрібно вказувати 5310100000", f.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J0602006_MonthlyFilingKeepsAndWritesItsMonth()
+        Dim f As FreeZvit.J0602006 = Open(1, 2018, #3/15/2018#, period:=4)
+        Assert.Equal(2, f.cmbType.Items.Count)
+        Row(f, 1, "02.01", "1", "", "", "", Cad, "12", "", "1000", "", "1")
+        Assert.Equal("120,00", f.txt3000.Text)
+        Assert.Equal("10,00", f.txt3003.Text)
+        Assert.Equal("0,00", f.txt3004.Text)
+        f.Button2.PerformClick()
+        Assert.Equal("16010034567890J0602006" & "1000000001" & "10320181601", FileN)
+        Assert.Contains("<PERIOD_MONTH>3</PERIOD_MONTH>", Sent())
+        Assert.Contains("<PERIOD_TYPE>1</PERIOD_TYPE>", Sent())
     End Sub
 
     <Fact>
