@@ -20,6 +20,8 @@ Partial Public Class JE05
 
 	Private Sub FormZv5_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+		ReDim Pole(7, 13)
+
 		Icon = Form1.Icon
 
 		Me.Text = Application.ProductName & " " & Application.ProductVersion & " - ЄСВ Додаток 5. Річний (" & YR & ")"
