@@ -222,7 +222,8 @@ L1_1:
                     My.Computer.FileSystem.CopyFile(Application.StartupPath & "\send\" & FoundFile, DirPath & "\" & FoundFile, True)
                     CntF = CntF + 1
                     Cnt = Cnt & vbCrLf & FoundFile
-                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\send\" & FoundFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                    ' FileIO's own DeleteFile: Mono's My.Computer proxy of it deletes a directory instead.
+                    Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(Application.StartupPath & "\send\" & FoundFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                 Loop
                 ' The word form follows the count: 1 gives Файл, 2–4 give файли, and 5 or more
                 ' give файлів.
