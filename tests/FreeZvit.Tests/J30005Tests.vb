@@ -89,4 +89,13 @@ Public Class J30005Tests
         Assert.IsType(Of FreeZvit.J30005)(f)
         Assert.Equal("Звіт до закінчення року не може бути початковим!", Typ(2, 1, "2500"))
     End Sub
+
+    <Fact>
+    Public Sub RegistryGivesTheSingleTaxPeriodWithinTheYear()
+        f = JE05Tests.OpenFromRegistry(2018, #2/10/2019#)
+        Assert.True(f.ch02.Checked)
+        Assert.False(f.ch01.Checked)
+        Assert.Equal({"01.01.2018", "31.12.2018", "6", "3723,00"}, {Pole(6, 3).Text, Pole(6, 4).Text, Pole(1, 1).Text, Pole(3, 1).Text})
+        JE05Tests.EndRegistry()
+    End Sub
 End Class

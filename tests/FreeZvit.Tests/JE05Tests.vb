@@ -33,6 +33,34 @@ Public Class JE05Tests
         Return p.StandardOutput.ReadToEnd()
     End Function
 
+    ' Opens yr's filing of the registry's entrepreneur 3012345670 in the registry mode (reestr.mdb
+    ' open, FZVIT off) as Form2 does; the caller ends it with EndRegistry.
+    Friend Shared Function OpenFromRegistry(ByVal yr As Integer, ByVal workDate As Date) As Form
+        TestDb.Reset()
+        IO.File.Delete(Application.StartupPath & "/reestr.mdb")
+        Process.Start("sqlite3", String.Format("""{0}/reestr.mdb"" "".read '{0}/../../../db/reestr.sql'""", Application.StartupPath)).WaitForExit()
+        dbRee.Open()
+        FZVIT = False
+        InfoVer()
+        crTIN = "3012345670"
+        FreeZvit.My.MyProject.Forms.Form3.List1.Items.Add(crTIN & "  КОВАЛЕНКО ОЛЕНА ПЕТРІВНА")
+        FreeZvit.My.MyProject.Forms.Form3.List1.SelectedIndex = 0
+        With FreeZvit.My.MyProject.Forms.Form2
+            .Show()
+            .cmbZV.SelectedIndex = frmArr(5, 0)
+            .DTPicker.Value = workDate
+            GUIDzv = crTIN & "51" & yr & "0100"
+            .LoadFrm()
+        End With
+        Return Application.OpenForms(Application.OpenForms.Count - 1)
+    End Function
+
+    Friend Shared Sub EndRegistry()
+        FZVIT = True
+        dbRee.Close()
+        IO.File.Delete(Application.StartupPath & "/reestr.mdb")
+    End Sub
+
     <Fact>
     Public Sub IncomeGivesBaseContributionTopUpAndTotals()
         Open(2015)
@@ -136,5 +164,13 @@ Public Class JE05Tests
         Open(2015, , "5000")
         Assert.Equal("Сума доходу не дорівнює чистому доходу з декларації (5000,00)", Typ(1, 1, "3000"))
         Assert.NotEqual("Сума доходу не дорівнює чистому доходу з декларації (5000,00)", Typ(1, 2, "2000"))
+    End Sub
+
+    <Fact>
+    Public Sub RegistryGivesTheSingleTaxMonths()
+        f = OpenFromRegistry(2016, #2/10/2017#)
+        Assert.True(f.RB2.Checked)
+        Assert.Equal({"", "1378,00", "303,16", "1600,00", "3797,64"}, {Pole(1, 1).Text, Pole(2, 1).Text, Pole(4, 1).Text, Pole(2, 12).Text, Pole(4, 13).Text})
+        EndRegistry()
     End Sub
 End Class
