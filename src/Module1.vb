@@ -222,7 +222,9 @@ L1_1:
                     My.Computer.FileSystem.CopyFile(Application.StartupPath & "\send\" & FoundFile, DirPath & "\" & FoundFile, True)
                     CntF = CntF + 1
                     Cnt = Cnt & vbCrLf & FoundFile
-                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\send\" & FoundFile, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                    ' The one-argument form (error dialogs only, deleted permanently): Mono's three-argument
+                    ' form deletes a directory of that name instead and fails.
+                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\send\" & FoundFile)
                 Loop
                 ' The word form follows the count: 1 gives Файл, 2–4 give файли, and 5 or more
                 ' give файлів.
