@@ -31,6 +31,8 @@ Partial Public Class J01019
         ' For example, a 90-character name shows its first 74 characters and then "...", 77 in
         ' all.
         If Len(lblTin.Text) > 77 Then lblTin.Text = Strings.Left(lblTin.Text, 74) & "..."
+        ' Slots 1..40 hold the report's fields and 101..805 the ГД cells; FieldSave reads up to 820.
+        ReDim pole(820)
         Call Loading()
     End Sub
 End Class

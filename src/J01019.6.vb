@@ -104,8 +104,9 @@ Partial Public Class J01019
         cmds = cmdJ & " -xml """ & PathXML & "\" & FileN & ".xml"" -xsl """ & Application.StartupPath & "\fop\" & Mid(FileN, 15, 8) & ".fo"" -pdf """ & PathXML & "\" & FileN & ".pdf"""
         PrnZvit(cmds, FileN, Mid(FileN, 15, 8))
 
-        ' The second document is printed only when field 9, 22 or 27 is nonzero.
-        If num(pole(9).Text, 2) <> 0 OrElse num(pole(22).Text, 2) <> 0 OrElse num(pole(27).Text, 2) <> 0 Then
+        ' The second document (the ГД appendix of the newer layout) is printed only when field 9,
+        ' 22 or 27 is nonzero.
+        If pole(1).Parent Is Panel2 AndAlso (num(pole(9).Text, 2) <> 0 OrElse num(pole(22).Text, 2) <> 0 OrElse num(pole(27).Text, 2) <> 0) Then
             cmds = cmdJ & " -xml """ & PathXML & "\" & Replace(FileN, cDoc & cDocSub, cDoc & cDocSubD) & ".xml"" -xsl """ & Application.StartupPath & "\fop\" & Mid(Replace(FileN, cDoc & cDocSub, cDoc & cDocSubD), 15, 8) & ".fo"" -pdf """ & PathXML & "\" & Replace(FileN, cDoc & cDocSub, cDoc & cDocSubD) & ".pdf"""
             PrnZvit(cmds, Replace(FileN, cDoc & cDocSub, cDoc & cDocSubD), Mid(Replace(FileN, cDoc & cDocSub, cDoc & cDocSubD), 15, 8))
         End If
