@@ -247,9 +247,9 @@ Partial Public Class J01019
     End Sub
     Private Sub txt_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRD.GotFocus, txtRN.GotFocus, txtON.GotFocus
         poleChange = False
-        ' Shortened names beginning with "R" show their Errors text. All others show their Tag in
-        ' lblGD.
-        If Mid(sender.NAME, 1, 1) = "R" Then
+        ' The report's fields (shortened names beginning with "R") and txtON, txtRD and txtRN show
+        ' their Errors text. The gd cells show their Tag in lblGD.
+        If Mid(sender.NAME, 1, 2) <> "gd" Then
             lblError.Text = Errors(sender)
         Else
             lblGD.Text = sender.tag
