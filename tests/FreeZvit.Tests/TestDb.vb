@@ -9,6 +9,9 @@ Public Module TestDb
     Sub Reset()
         mBoxShow = True
         FZVIT = True
+        ' A test class whose constructor remakes the globals (StartupTests) leaves new, closed
+        ' connections behind while the last test's forms are open; their Disposed handlers query them.
+        If dbZvit IsNot Nothing AndAlso dbZvit.State = ConnectionState.Closed Then dbZvit.Open() : dbSpr.Open()
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
             If Not TypeOf f Is FreeZvit.Form1 Then f.Dispose()
         Next
