@@ -173,4 +173,19 @@ Public Class JE05Tests
         Assert.Equal({"", "1378,00", "303,16", "1600,00", "3797,64"}, {Pole(1, 1).Text, Pole(2, 1).Text, Pole(4, 1).Text, Pole(2, 12).Text, Pole(4, 13).Text})
         EndRegistry()
     End Sub
+
+    <Fact>
+    Public Sub PrintMakesThePdfsOfBothAppendicesAndOfTheTaxOfficeFiles()
+        Dim output As String = Application.StartupPath & "/output/"
+        For Each s As String In IO.Directory.GetFiles(output) : IO.File.Delete(s) : Next
+        Open(2015)
+        f.Button3.PerformClick()
+        f.Button6.PerformClick()
+        Open(2016)
+        f.Button3.PerformClick()
+        Dim pdfs As String() = IO.Directory.GetFiles(output, "*.pdf").Select(Function(s) IO.Path.GetFileName(s)).OrderBy(Function(s) s).ToArray()
+        Assert.Equal({"16012876543211F3000511100000000051220161601.pdf", "16012876543211F3050111100000000051220161601.pdf",
+                      "2876543211_E05T00I.pdf", "2876543211_E05T01I.pdf", "2876543211_E05T02I.pdf", "2876543211_E06T09I.pdf"}, pdfs)
+        Assert.Empty(IO.Directory.GetFiles(output, "E05*.xml"))
+    End Sub
 End Class
