@@ -4,6 +4,9 @@ Public Class Dialog1
         ' Third character of the button name, so "bt3" gives "3".
         mRes = Mid(sender.name, 3, 1)
         mBoxShow = False
+        ' Closed before it is disposed: Mono ends the modal loop of a form disposed while shown
+        ' (bt0 has no DialogResult) without enabling the other windows again.
+        Me.Close()
         Me.Dispose()
     End Sub
 

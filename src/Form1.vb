@@ -395,9 +395,9 @@ Public Class Form1
             SaveFileDialog1.FileName = Now.ToString("ddMMyyyy_HHmm")
             SaveFileDialog1.ShowDialog()
             Dim bk As String = SaveFileDialog1.FileName
-            ' After Cancel, FileName stays the preset name without a drive colon, so no archive is
+            ' After Cancel, FileName stays the preset name, which is no full path, so no archive is
             ' written.
-            If InStr(bk, ":") > 0 Then
+            If IO.Path.IsPathRooted(bk) Then
                 ' dbZvit is closed while the file is zipped and reopened afterwards.
                 dbZvit.Close()
                 Using zipbase As New ZipFile(bk)
@@ -435,7 +435,7 @@ Public Class Form1
             SaveFileDialog1.FileName = Now.ToString("ddMMyyyy_HHmm")
             SaveFileDialog1.ShowDialog()
             Dim bk As String = SaveFileDialog1.FileName
-            If InStr(bk, ":") > 0 Then
+            If IO.Path.IsPathRooted(bk) Then
                 dbZvit.Close()
                 Using zipbase As New ZipFile(bk)
                     If Dir(bk) = "" Then

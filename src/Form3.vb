@@ -2,6 +2,7 @@ Imports Ionic.Zip
 Public Class Form3
 
     Private Sub Form3_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
+        On Error Resume Next ' user32 is Windows' own: elsewhere these calls fail and are skipped, as in Form1
         ' The array is never filled, so every pass activates the layout handle 0.
         Dim aLayouts(256) As Long
         Dim sKLName As String = StrDup(10, "0")
@@ -134,9 +135,9 @@ Public Class Form3
         SaveFileDialog1.FileName = Now.ToString("ddMMyyyy_HHmm")
         SaveFileDialog1.ShowDialog()
         zFile = SaveFileDialog1.FileName
-        ' A cancelled dialog keeps the default name, which has no drive colon, so nothing is
+        ' A cancelled dialog keeps the default name, which is no full path, so nothing is
         ' archived.
-        If InStr(zFile, ":") > 0 Then
+        If IO.Path.IsPathRooted(zFile) Then
             ' Zvit.mdb is closed so the file can be read; it is reopened at the end.
             dbZvit.Close()
             zNew = New ZipFile(zFile)
@@ -197,10 +198,12 @@ EE:     mBox("Помилка відновлення!" & vbCrLf & _
 
     Private Sub КлієнтськийРежимToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles КлієнтськийРежимToolStripMenuItem.Click
         FZVIT = True
+        ' Hidden first: under Mono, Shown runs inside Show, and an empty list there goes on to
+        ' Form4, whose registry picker shows this form modally.
+        Me.Hide()
         Form1.Show()
         Form1.Poisk("")
         Form1.txtPoisk.Focus()
-        Me.Hide()
     End Sub
 
 #Region "ME-Move"
