@@ -16,17 +16,18 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub FrmArrPointsAtTheReportInBothLists()
-        ' F list after Form2_Load's RemoveAt(8/4/1); J list after its item edits and the S01xxx item.
-        Dim f() As String = {"30004", "30005", "01001", "0103x", "02095", "03020", "05001", "05002", "06020", "08001", "30010", "xxxxx"}
-        Dim j() As String = {"30004", "01019", "01035", "01038", "01081", "02014", "02095", "03020", "03021", "05001", "05002", "06020", "08001", "30010", "xxxxx", "01xxx"}
-        Assert.Equal("01001", f(frmArr(4, 0)))
-        Assert.Equal("06020", f(frmArr(8, 0)))
-        Assert.Equal("30005", f(frmArr(5, 0)))
-        Assert.Equal("01019", j(frmArr(17, 1)))
-        Assert.Equal("01081", j(frmArr(18, 1)))
-        Assert.Equal("01035", j(frmArr(3, 1)))
-        Assert.Equal("06020", j(frmArr(8, 1)))
+    Public Sub Form2SelectsTheReportOfFrmInEitherList()
+        ' Frm carries over between profiles; Form2_Load picks its report in the profile's own list.
+        TestDb.Reset()
+        TestDb.AddProfile("3012345670")
+        TestDb.AddProfile("34567890")
+        For Each c As String In {"3012345670 4 F01001", "3012345670 5 F30005", "3012345670 8 F06020", "3012345670 17 F30004",
+                                 "34567890 17 J01019", "34567890 18 J01081", "34567890 3 J01035", "34567890 8 J06020"}
+            Dim a() As String = c.Split(" "c)
+            Assert.StartsWith(a(2), FrameTests.Reports(a(0), a(1)).cmbZV.Text)
+        Next
+        ' Closed while its database is open: the next test's start-up globals are new connections.
+        FreeZvit.My.MyProject.Forms.Form2.Dispose()
     End Sub
 
     <Fact>
