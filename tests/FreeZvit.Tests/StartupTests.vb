@@ -1,7 +1,8 @@
 ' The start-up globals the forms read, and Module1's rules the jobs rest on.
 Public Class StartupTests
     Public Sub New()
-        FreeZvit.My.MyApplication.Globals()
+        ' Once: new connections would leave the forms other tests left open without their database.
+        If dbZvit Is Nothing Then FreeZvit.My.MyApplication.Globals()
     End Sub
 
     <Fact>
@@ -26,8 +27,6 @@ Public Class StartupTests
             Dim a() As String = c.Split(" "c)
             Assert.StartsWith(a(2), FrameTests.Reports(a(0), a(1)).cmbZV.Text)
         Next
-        ' Closed while its database is open: the next test's start-up globals are new connections.
-        FreeZvit.My.MyProject.Forms.Form2.Dispose()
     End Sub
 
     <Fact>
