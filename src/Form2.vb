@@ -1353,7 +1353,7 @@ L0:
             ' is open.
             Me.Hide()
         Catch ex As Exception
-            mBox(ex.Message, 0, 0, "OK", "ОК", "", "", 2)
+            mBox(ex.Message, 1, 0, "OK", "ОК", "", "", 2)
         End Try
 
 
