@@ -4,6 +4,7 @@
 set -eo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/FreeZvit.Tests/FreeZvit.Tests.vbproj -c Release -nologo -v q
+dotnet build stubs/ZvitOK/ZvitOK.vbproj -c Release -nologo -v q
 cd src/bin/Release/net48
 LANG=uk_UA.UTF-8 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
   mono xunit.console.exe FreeZvit.Tests.dll -noappdomain -noshadow -parallel none "$@" | tee xunit.log
