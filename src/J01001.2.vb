@@ -14,6 +14,7 @@ Partial Public Class J01001
     End Sub
 
     Private Sub FormZv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReDim Pole(90, 30)
         Me.Icon = Form1.Icon
         Me.Text = System.Windows.Forms.Application.ProductName & " " & System.Windows.Forms.Application.ProductVersion & " - Декларація про доходи (" & MN & "'" & YR & ")"
         If TP = 3 Then Gr5.Visible = True Else : Me.Height -= 75 * Siz : Gr5.Visible = False

@@ -16,6 +16,7 @@ Partial Public Class J0100104
     End Sub
 
     Private Sub FormZv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReDim Pole(24, 30)
         Me.Icon = Form1.Icon
         Me.Text = Application.ProductName + " " + Application.ProductVersion + " - Декларація про доходи (" & MN & "'" & YR & ")"
         If Tp = 3 Then Gr0.Visible = True Else Me.Height -= 75 * Siz : Gr0.Visible = False
