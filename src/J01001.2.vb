@@ -17,7 +17,7 @@ Partial Public Class J01001
         ReDim Pole(90, 30)
         Me.Icon = Form1.Icon
         Me.Text = System.Windows.Forms.Application.ProductName & " " & System.Windows.Forms.Application.ProductVersion & " - Декларація про доходи (" & MN & "'" & YR & ")"
-        If TP = 3 Then Gr5.Visible = True Else : Me.Height -= 75 * Siz : Gr5.Visible = False
+        If TP = 3 Then Gr5.Visible = True Else Me.Height -= 75 * Siz : Gr5.Visible = False
         On Error Resume Next
         lblTin.Text = Trim(IIf(FZVIT, Form1.lstRee.Text, Form3.List1.Text))
         Dim i, j, n1, n2 As Integer
@@ -52,7 +52,7 @@ Partial Public Class J01001
             ' rows 16 to 19 and 6 for the rest. From the last column, row 00 jumps to its column 7
             ' and any other row goes to column 1 of the next row.
             If Microsoft.VisualBasic.Right(sender.name, 1) = IIf(num(Mid(sender.name, 5, 1), 2) > 5, IIf(num(Mid(sender.name, 4, 1), 2) = 0, 4, 5), 6) Then
-                If num(Mid(sender.name, 4, 2), 2) = 0 Then Pole(0, 7).Focus() Else : Pole(Mid(sender.name, 4, 2) + 1, 1).Focus()
+                If num(Mid(sender.name, 4, 2), 2) = 0 Then Pole(0, 7).Focus() Else Pole(Mid(sender.name, 4, 2) + 1, 1).Focus()
             Else
                 Pole(Mid(sender.name, 4, 2), Microsoft.VisualBasic.Right(sender.name, 1) + 1).Focus()
             End If
@@ -83,7 +83,7 @@ Partial Public Class J01001
         If poleChange Then
             If sender.text <> "" Then
                 If n1 < 6 Then
-                    If n2 = 1 Then sender.text = Replace(sender.text, ",", ".") Else : If n2 < 7 Then sender.text = to_num(sender.text, 2)
+                    If n2 = 1 Then sender.text = Replace(sender.text, ",", ".") Else If n2 < 7 Then sender.text = to_num(sender.text, 2)
                 ElseIf n1 < 11 Then
                     ' Out-of-range codes fall back to 1 and out-of-range years to the report year.
                     ' Column 4 keeps only the flag value 1 and is cleared otherwise.

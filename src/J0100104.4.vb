@@ -185,8 +185,7 @@ Partial Public Class J0100104
                     ElseIf row("ROW") < 106 Then
                         Dim i2 As Integer, i3 As Object
                         For i2 = 1 To 3
-                            ' The third sub-row of each packed row takes only column 1.
-                            For i3 = 1 To IIf(i2 = 3, 1, 7)
+                            For i3 = 1 To 7
                                 If (row("ROW") - 101) * 3 + i2 > 5 And (row("ROW") - 101) * 3 + i2 < 16 Then
                                     Pole((row("ROW") - 101) * 3 + i2, i3).Text = row("p" & ((i2 - 1) * 10 + i3))
                                     If i3 = 2 Then
