@@ -4,6 +4,8 @@ Public Class Dialog1
         ' Third character of the button name, so "bt3" gives "3".
         mRes = Mid(sender.name, 3, 1)
         mBoxShow = False
+        ' Closed before it is disposed, so the modal loop ends and re-enables the other forms.
+        Me.Close()
         Me.Dispose()
     End Sub
 
