@@ -21,6 +21,8 @@ Partial Public Class J01081
         ' This default holds only when no ROW 0 is saved, because ROW 0 sets chkLIQ again.
         If YR = Year(Now) Then chkLIQ.Checked = True
 
+        ' FieldSave writes eight rows of 30 fields, pole(1) to pole(240).
+        ReDim pole(240)
         Loading()
         Addons(1)
 

@@ -112,8 +112,9 @@ Partial Public Class J01081
 
     End Sub
     Private Sub mnuExp2Flash_Click()
-        ' Pads TN to 10 digits, for example 12345 becomes 0000012345.
-        FileN = "*" & Strings.Right("0000000000" & TN, 10) & "J01081*.xml"
+        ' Pads TN to 10 digits, for example 12345 becomes 0000012345. "?81" takes the
+        ' declaration (081) and its appendices (181, 281, 381, 681) that formFile writes.
+        FileN = "*" & Strings.Right("0000000000" & TN, 10) & "J01?81*.xml"
         ExpFlash(FileN)
     End Sub
 

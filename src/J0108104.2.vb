@@ -28,6 +28,8 @@ Partial Public Class J0108104
         If Len(lblTin.Text) > 77 Then lblTin.Text = Strings.Left(lblTin.Text, 74) & "..."
         If YR = Year(Now) Then chkLIQ.Checked = True
 
+        ' FieldSave writes eight rows of 30 fields, pole(1) to pole(240).
+        ReDim pole(240)
         Call Loading()
         Call Addons()
     End Sub
@@ -85,9 +87,10 @@ Partial Public Class J0108104
                     Next
                 Else
                     For i As Integer = 1 To 30
-                        ' Field indices above 211 are skipped. For example, ROW 8 covers 211 to
-                        ' 240, so only p1 lands, in pole(211). ROW 3, p5 goes to pole(65).
-                        If i + (row.Item("ROW") - 1) * 30 <= 211 Then
+                        ' Field indices above 228 are skipped. For example, ROW 8 covers 211 to
+                        ' 240, so only p1 to p18 land, in pole(211) to pole(228). ROW 3, p5 goes
+                        ' to pole(65).
+                        If i + (row.Item("ROW") - 1) * 30 <= 228 Then
                             Me.pole(i + (row.Item("ROW") - 1) * 30).Text = row.Item("p" & i)
                         End If
                     Next
