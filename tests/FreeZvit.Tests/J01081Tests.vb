@@ -75,6 +75,12 @@ Public Class J01081Tests
         Assert.Contains("<DOC TYPE=""2"" NUM=""1"">", a)
         Assert.Contains("<R0111G3>500.00</R0111G3>", a)
         Assert.Contains("<R003G3>500.00</R003G3>", a)
+        ' The program's own OleDb types (the Jet stand-in), late-bound: System.Data has the same names.
+        Dim q As Object = Activator.CreateInstance(dbZvit.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), "SELECT FN FROM ZVREG WHERE GUIDzv='" & GUIDzv & "'", dbZvit)
+        Dim r As Object = q.ExecuteReader()
+        r.Read()
+        Assert.Equal(Strings.Left(fn(0), 43), r("FN"))
+        r.Close()
         f.Dispose()
     End Sub
 
