@@ -12,10 +12,6 @@ Public Class J01001Tests
         m.Invoke(frm, If(m.GetParameters().Length = 2, New Object() {t, EventArgs.Empty}, New Object() {t}))
     End Sub
 
-    Private Shared Sub Run(ByVal frm As Form, ByVal name As String, ParamArray args() As Object)
-        frm.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, args)
-    End Sub
-
     Private Shared Function Xml(ByVal folder As String, ByVal name As String) As String
         Return IO.File.ReadAllText(Application.StartupPath & "/" & folder & "/" & name & ".xml", Text.Encoding.GetEncoding(1251))
     End Function

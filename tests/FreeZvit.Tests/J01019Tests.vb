@@ -18,10 +18,6 @@ Public Class J01019Tests
         Next
     End Sub
 
-    Private Shared Sub Run(f As Form, name As String, ParamArray args() As Object)
-        f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
-    End Sub
-
     ' A key pressed in the field, then focus leaves it.
     Private Shared Sub Type(f As Form, box As Control, text As String)
         box.Text = text

@@ -11,11 +11,6 @@ Public Class J0103xTests
         Next
     End Sub
 
-    ' A private routine or event raiser of the form (Filler after typing, OnClick, OnDoubleClick).
-    Private Shared Sub Run(ByVal o As Object, ByVal name As String, ParamArray args() As Object)
-        o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, args)
-    End Sub
-
     ' Types into a field and leaves it, as the user does.
     Private Shared Sub Type(ByVal f As Form, ByVal box As TextBox, ByVal text As String)
         box.Text = text

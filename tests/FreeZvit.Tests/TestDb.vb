@@ -69,4 +69,9 @@ Public Module TestDb
         mBoxShow = True
         Return Application.OpenForms(Application.OpenForms.Count - 1)
     End Function
+
+    ''' <summary>A private routine or event raiser of a form or control (Filler after typing, OnClick …).</summary>
+    Sub Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args() As Object)
+        o.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(o, args)
+    End Sub
 End Module
