@@ -69,6 +69,12 @@ Public Class Form3
         End
     End Sub
 
+    Private Sub Form3_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.VisibleChanged
+        ' Mono's modal dialogs disable the open forms, this one too while "Клієнтський режим" only
+        ' hides it; shown again (as Form4's registry picker) it takes input.
+        If Visible Then Enabled = True
+    End Sub
+
     Private Sub Form3_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.Icon = Form1.Icon
         Me.Text = Application.ProductName & " " & Application.ProductVersion

@@ -138,7 +138,7 @@ Partial Public Class J01001
                     FF.WriteLine(to_nil("R01G" & c, Pole(5, c).Text, 0, 4))
                 Next
                 For c As Integer = 1 To 7
-                    FF.WriteLine(to_nil("R" & (c + 1).ToString("00") & "G1", Pole(0, c).Text, 0, 4))
+                    FF.WriteLine(to_nil("R" & (c + 1).ToString("00") & "G1", IIf(Pole(0, c).Text = "-", "", Pole(0, c).Text), 0, 4))
                 Next
             End If
             FF.WriteLine(to_nil("HBOS", sNAME, 0, 4))
@@ -159,7 +159,7 @@ Partial Public Class J01001
         If mBox("Файли сформовано: " & xPath & "\" & vbCrLf & ffNames, IIf(ZvitOK, 3, 2), 0, "ОК", "На флешку", IIf(ZvitOK, "ZvitOK", ""), "", 0) = 1 Then
             mnuExp2Flash_Click()
         Else
-            If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\""")
+            If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
     End Sub
 

@@ -162,7 +162,7 @@ Partial Public Class J0100104
         If mBox("Файли сформовано: " & xPath & "\" & vbCrLf & ffNames, IIf(ZvitOK, 3, 2), 0, "ОК", "На флешку", IIf(ZvitOK, "ZvitOK", ""), "", 0) = 1 Then
             mnuExp2Flash_Click()
         Else
-            If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\""")
+            If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
     End Sub
 

@@ -498,6 +498,7 @@ Public Class J01033
                     '******************************************
                     For Each r As Common.DbDataRecord In readZvit
                         If r("ROW") = 0 Then
+                            cmbStavka.SelectedIndex = num(r("p22"), 0)
                             For m = 1 To 4
                                 Pole(1, m).Text = r("p" & m)
                                 Pole(4, m).Text = r("p" & m + 4)
@@ -506,7 +507,6 @@ Public Class J01033
                                 If m = 4 And num(Pole(9, m).Text, 2) = 0 Then Pole(9, m).Text = r("p" & m + 16)
                             Next
                             txt3gr90.Text = r("p21")
-                            cmbStavka.SelectedIndex = num(r("p22"), 0)
                             t2t4(1) = num(r("p23"), 2)
                             t2t4(2) = num(r("p24"), 2)
                         ElseIf r("ROW") < 10 Then

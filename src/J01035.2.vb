@@ -100,7 +100,7 @@ ErrFile2:
         If mBox("Файл сформовано: " & xPath & "\" & vbCrLf & ffNames, IIf(ZvitOK, 3, 2), 0, "ОК", "На флешку", IIf(ZvitOK, "ZvitOK", ""), "", 0) = 1 Then
             mnuExp2Flash_Click()
         Else
-            If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\""")
+            If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
     End Sub
 End Class

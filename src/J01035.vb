@@ -339,6 +339,7 @@ Public Class J01035
         Dim tPath As String = Application.StartupPath & "\output"
 
         formFile(False)
+        If tHNY.Text = "" Then Exit Sub
 
         ' The 8 characters from position 15 of FileN select the .fo template and are passed to
         ' PrnZvit.

@@ -312,7 +312,7 @@ Partial Class J0602006
         Me.Pn00.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Pn00.Location = New System.Drawing.Point(5, 110)
         Me.Pn00.Name = "Pn00"
-        Me.Pn00.Size = New System.Drawing.Size(1002, 64)
+        Me.Pn00.Size = New System.Drawing.Size(1014, 64)
         '
         'txt001
         '
@@ -452,14 +452,14 @@ Partial Class J0602006
         Me.txt013.Multiline = True
         Me.txt013.Name = "txt013"
         Me.txt013.ReadOnly = True
-        Me.txt013.Size = New System.Drawing.Size(33, 46)
+        Me.txt013.Size = New System.Drawing.Size(45, 46)
         Me.txt013.TabStop = False
         Me.txt013.Text = "%"
         Me.txt013.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'txt014
         '
-        Me.txt014.Location = New System.Drawing.Point(858, 18)
+        Me.txt014.Location = New System.Drawing.Point(870, 18)
         Me.txt014.Multiline = True
         Me.txt014.Name = "txt014"
         Me.txt014.ReadOnly = True
@@ -470,7 +470,7 @@ Partial Class J0602006
         '
         'txt015
         '
-        Me.txt015.Location = New System.Drawing.Point(913, 0)
+        Me.txt015.Location = New System.Drawing.Point(925, 0)
         Me.txt015.Multiline = True
         Me.txt015.Name = "txt015"
         Me.txt015.ReadOnly = True
@@ -481,7 +481,7 @@ Partial Class J0602006
         '
         'txtB0
         '
-        Me.txtB0.Location = New System.Drawing.Point(978, 0)
+        Me.txtB0.Location = New System.Drawing.Point(990, 0)
         Me.txtB0.Multiline = True
         Me.txtB0.Name = "txtB0"
         Me.txtB0.ReadOnly = True
@@ -529,7 +529,7 @@ Partial Class J0602006
         Me.TextBox19.Multiline = True
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.ReadOnly = True
-        Me.TextBox19.Size = New System.Drawing.Size(148, 18)
+        Me.TextBox19.Size = New System.Drawing.Size(160, 18)
         Me.TextBox19.TabStop = False
         Me.TextBox19.Text = "Пільга"
         Me.TextBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -725,7 +725,7 @@ Partial Class J0602006
         '
         Me.Pn0.Location = New System.Drawing.Point(5, 174)
         Me.Pn0.Name = "Pn0"
-        Me.Pn0.Size = New System.Drawing.Size(1002, 332)
+        Me.Pn0.Size = New System.Drawing.Size(1014, 332)
         '
         'Pn1
         '
@@ -1409,7 +1409,7 @@ Partial Class J0602006
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(1012, 620)
+        Me.ClientSize = New System.Drawing.Size(1024, 620)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.PanelSPR)

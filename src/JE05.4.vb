@@ -81,13 +81,13 @@ On_Error_Resume_Next:
         sw.WriteLine(to_nil("FORM_TYPE", TP, 0, 4))
         sw.WriteLine("   </HEADER>")
         sw.WriteLine("   <TABLE>")
-        ' A cell reading "//" counts as an empty month. The category flag becomes 1 if any of the
+        ' A cell reading "//" or nothing counts as an empty month. The category flag becomes 1 if any of the
         ' twelve months holds anything else.
         For inti = 1 To 12
-            If Pole(1, inti).Text <> "/" & "/" Then intj = 1
+            If Pole(1, inti).Text <> "/" & "/" And Pole(1, inti).Text <> "" Then intj = 1
         Next
         For inti = 1 To 12
-            If Pole(2, inti).Text <> "/" & "/" Then intl = 1
+            If Pole(2, inti).Text <> "/" & "/" And Pole(2, inti).Text <> "" Then intl = 1
         Next
         ' The first-category count goes to N1_0 when cOPF is 910 or 81, otherwise to N3_0.
         ' Attachment suffix 1 or 3 follows the same rule. NN_0 counts the attachments, 0 to 2.

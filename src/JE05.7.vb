@@ -16,18 +16,24 @@ Partial Public Class JE05
         GUIDzv = Strings.Left(GUIDzv, 18) & Strings.Right("00" & CN, 2)
 
         Com.Parameters.Clear()
-        Com.CommandText = "INSERT INTO ZVREG VALUES (?," & ZV & "," & TP & "," & MN & "," & YR & "," & CN & _
-            ",'',?,'',#" & DReg.ToString("MM.dd.yyyy").Replace(".", "/") & "#)"
+        Com.CommandText = "INSERT INTO ZVREG VALUES (?,?,?,?,?,?,'',?,'',?)"
         Com.Parameters.AddWithValue("@TN", TN)
+        Com.Parameters.AddWithValue("@ZV", ZV)
+        Com.Parameters.AddWithValue("@TP", TP)
+        Com.Parameters.AddWithValue("@MN", MN)
+        Com.Parameters.AddWithValue("@YR", YR)
+        Com.Parameters.AddWithValue("@CN", CN)
         Com.Parameters.AddWithValue("@GUIDzv", GUIDzv)
+        Com.Parameters.AddWithValue("@DReg", DReg.Date)
         Com.ExecuteNonQuery()
 
         ' Rows 1-7 keep months 1-12 in p1-p12; row 6 keeps the contract in p1-p5 and the activity
         ' type and both check boxes in p10-p12, as Loading reads them back.
         For i = 1 To 7
             Com.Parameters.Clear()
-            Com.CommandText = "INSERT INTO ZV VALUES (?," & i
+            Com.CommandText = "INSERT INTO ZV VALUES (?,?"
             Com.Parameters.AddWithValue("@GUIDzv", GUIDzv)
+            Com.Parameters.AddWithValue("@ROW", i)
             For j = 1 To 30
                 Com.CommandText = Com.CommandText & ",?"
                 If i = 6 And j = 10 Then

@@ -284,17 +284,27 @@ Public Class FrameTests
         Reestr(True)
         Dim f As FreeZvit.My.MyProject.MyForms = FreeZvit.My.MyProject.Forms
         Dim pick As New Timer With {.Interval = 100, .Enabled = True}
+        Dim usable As Boolean
         AddHandler pick.Tick, Sub()
                                   If Not f.Form3.Visible Then Return
                                   pick.Dispose()
+                                  usable = f.Form3.Enabled
+                                  ' A disabled picker never closes: the fault fails the test instead of hanging it.
+                                  f.Form3.Enabled = True
                                   f.Form3.List1.SelectedIndex = f.Form3.List1.FindString("  34567890")
                                   Raise(f.Form3.List1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
                               End Sub
         Try
+            ' The registry mode first, left as "Клієнтський режим" leaves it: the picker only hidden.
+            FZVIT = False
+            f.Form3.Show()
+            f.Form3.Hide()
+            FZVIT = True
             AED = 1
             Answer(1)
             f.Form4.Show()
             Assert.Equal("Завантажити дані з Реєстру ПП?", Said(0))
+            Assert.True(usable)
             With f.Form4
                 Assert.Equal("34567890|ТОВ ""ПОЛТАВА-ТОРГ""|1601654321|2876543211|3123456789|ЄВРОПЕЙСЬКА|40|А", .txtKod.Text & "|" & .txtName.Text & "|" & .TextBox5.Text & "|" & .txtINNdir.Text & "|" & .txtINNbuh.Text & "|" & .TextBox13.Text & "|" & .TextBox3.Text & "|" & .TextBox12.Text)
                 Assert.StartsWith("240", .ComboBox1.Text)

@@ -96,7 +96,10 @@ Public Class J01001Tests
         Assert.Contains("<PERIOD_TYPE>2</PERIOD_TYPE>", x)
         Assert.Contains("<FILENAME>16012876543211F0110403100000000020320151601.XML</FILENAME>", x)
         Assert.Contains("<R02G1>5000.00</R02G1>", x)
-        Assert.Contains("<T1RXXXXG1S ROWNUM=""1"">47.11</T1RXXXXG1S>", Xml("send", Replace(FileN, "F01001", "F01104")))
+        x = Xml("send", Replace(FileN, "F01001", "F01104"))
+        Assert.Contains("<T1RXXXXG1S ROWNUM=""1"">47.11</T1RXXXXG1S>", x)
+        ' The next-year advance shows "-" in a quarter and is written empty.
+        Assert.Contains("<R08G1 xsi:nil=""true""></R08G1>", x)
         ' Printing writes the same files into output\; without a KVED there is no attachment.
         Fill(frm, "txt011", "")
         Run(frm, "formFile", False)

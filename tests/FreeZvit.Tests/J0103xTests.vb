@@ -131,16 +131,18 @@ Public Class J0103xTests
         TestDb.AddProfile(FTIN)
         Dim f As FreeZvit.J01033 = OpenF(1, 1)
         Type(f, f.txt3gr92, "100000")
+        ' At 3 % the original declared 3000.
+        f.cmbStavka.SelectedIndex = 1
         f.Button1.PerformClick()
         f.Button4.PerformClick()
         f = OpenF(3, 1)
         Assert.True(f.Gr5.Visible)
-        Assert.Equal("5000,00", f.txt5gr81.Text)
+        Assert.Equal("3000,00", f.txt5gr81.Text)
         Type(f, f.txt3gr92, "150000")
-        Assert.Equal("7500,00", f.txt5gr82.Text)
-        Assert.Equal("75,00", f.txt5gr83.Text)
-        ' 2500 unpaid from 21.05.2019, 94 days at 18 % by 20.11.2019.
-        Assert.Equal("115,89", f.txt5gr84.Text)
+        Assert.Equal("4500,00", f.txt5gr82.Text)
+        Assert.Equal("45,00", f.txt5gr83.Text)
+        ' 1500 unpaid from 21.05.2019, 94 days at 18 % by 20.11.2019.
+        Assert.Equal("69,53", f.txt5gr84.Text)
         ' A "-" typed into the penalty stays.
         Type(f, f.txt5gr84, "-")
         Type(f, f.txt3gr92, "160000")
@@ -219,6 +221,9 @@ Public Class J0103xTests
         f.Button2.PerformClick()
         Assert.StartsWith("Вкажіть порядковий №", FreeZvit.My.MyProject.Forms.Dialog1.Label1.Text)
         Assert.Empty(IO.Directory.GetFiles(Application.StartupPath & "/send", "*" & JTIN & "J01035*"))
+        ' "Друк" stops at the same message.
+        f.Button3.PerformClick()
+        Assert.StartsWith("Вкажіть порядковий №", FreeZvit.My.MyProject.Forms.Dialog1.Label1.Text)
         f.tHNY.Text = "2"
         f.Button2.PerformClick()
         Dim x As String = SendFile("*" & JTIN & "J010350510000000003062019*.xml")

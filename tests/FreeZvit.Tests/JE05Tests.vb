@@ -129,7 +129,11 @@ Public Class JE05Tests
         Assert.Contains("<TIN>2876543211</TIN>", t1)
         Assert.Contains("<SUM01_1>1000.00</SUM01_1>", t1)
         Assert.Contains("<TSUM01>347.00</TSUM01>", t1)
-        Assert.Contains("<PERIOD_YEAR>2015</PERIOD_YEAR>", Unzip("*E05IF.pfz", "E05T00I.xml"))
+        ' The single-tax table is unused: no appendix for it.
+        Dim t0 As String = Unzip("*E05IF.pfz", "E05T00I.xml")
+        Assert.Contains("<PERIOD_YEAR>2015</PERIOD_YEAR>", t0)
+        Assert.Contains("<N2_0>0</N2_0>", t0)
+        Assert.Empty(Unzip("*E05IF.pfz", "E05T02I.xml"))
         f.Button5.PerformClick()
         Assert.Contains("<SUM01_1>75.65</SUM01_1>", Unzip("*E06IF.pfz", "E06T03I.xml"))
     End Sub
@@ -185,7 +189,7 @@ Public Class JE05Tests
         f.Button3.PerformClick()
         Dim pdfs As String() = IO.Directory.GetFiles(output, "*.pdf").Select(Function(s) IO.Path.GetFileName(s)).OrderBy(Function(s) s).ToArray()
         Assert.Equal({"16012876543211F3000511100000000051220161601.pdf", "16012876543211F3050111100000000051220161601.pdf",
-                      "2876543211_E05T00I.pdf", "2876543211_E05T01I.pdf", "2876543211_E05T02I.pdf", "2876543211_E06T09I.pdf"}, pdfs)
+                      "2876543211_E05T00I.pdf", "2876543211_E05T01I.pdf", "2876543211_E06T09I.pdf"}, pdfs)
         Assert.Empty(IO.Directory.GetFiles(output, "E05*.xml"))
     End Sub
 End Class
