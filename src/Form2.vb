@@ -152,6 +152,7 @@ Public Class Form2
             treeZvit.SelectedNode = treeZvit.Nodes(rType(0).Index).LastNode
 
         End If
+        readZvit.Close()
         treeZvit.Select()
 
     End Sub
@@ -586,6 +587,7 @@ Public Class Form2
         cmbTP.Items.Add("Звітна нова")
         cmbTP.Items.Add("Уточнююча")
         cmbTP.SelectedIndex = 0
+        cmbTP.Enabled = True
         SelectList()
     End Sub
     Private Sub zJ03021()
@@ -1000,6 +1002,7 @@ L0:
                 Next
             Else
                 If s(i_kved) <> "" Then mBox(s(i_kved) + " - КВЕД відсутній у довіднику. Відкорегуйте профіль!", 1, 0, "OK", "", "", "", 2)
+                rowx.Close()
                 Exit Sub
             End If
             rowx.Close()
@@ -1198,6 +1201,7 @@ L0:
                         sKVED(mI, 2) = row4("NU")
                     Next
                 End If
+                rowx.Close()
             Next
         End If
         cTel = Replace(cTel, "-", "")

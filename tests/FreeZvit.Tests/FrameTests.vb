@@ -251,6 +251,10 @@ Public Class FrameTests
             Assert.Equal("S01xxx - Фінансова (статистична) звітність", .cmbZV.Items(15))
             Assert.Equal(16, .cmbZV.Items.Count)
             Assert.Equal(4, .cmbMN.Items.Count)
+            ' J06020 has a single type; J01081 after it offers its three again.
+            .cmbZV.SelectedIndex = frmArr(8, 1)
+            .cmbZV.SelectedIndex = frmArr(18, 1)
+            Assert.True(.cmbTP.Enabled)
         End With
     End Sub
 
