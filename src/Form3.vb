@@ -53,6 +53,7 @@ Public Class Form3
             List1.Items.Add(Strings.Right("  " & dbr("TIN"), 10) & _
                             "  " & dbr("Name"))
         Next dbr
+        drr.Close()
         ' In client mode the registry connection is closed after each search, so it is reopened
         ' above.
         If FZVIT Then dbRee.Close()
@@ -191,8 +192,8 @@ Public Class Form3
                 End Using
                 dbZvit.Open()
                 Poisk()
+                mBox("Дані відновлено успішно!", 1, 0, "OK", "", "", "", 0)
             End If
-            mBox("Дані відновлено успішно!", 1, 0, "OK", "", "", "", 0)
         End If
         Exit Sub
 EE:     mBox("Помилка відновлення!" & vbCrLf & _
