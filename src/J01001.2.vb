@@ -176,6 +176,7 @@ Partial Public Class J01001
                                 sNDR = Pole(n1, n2).Text & " - " & Microsoft.VisualBasic.Left(dr("NU"), 66) & "..."
                             Next
                         End If
+                        readZvit.Close()
                 End Select
             End If
         End If
