@@ -109,6 +109,7 @@ Partial Public Class J01001
         For Each ITog1 As DbDataRecord In readZvit
             mzp = to_num(ITog1.Item("ZN"), 2)
         Next
+        readZvit.Close()
 
         If (cOPF = 910 Or cOPF = 94) Or cOPF = 81 Then
             Pole(1, 1).Text = cKVED  ' с 21 по 24 приложение 14
@@ -128,6 +129,7 @@ Partial Public Class J01001
                 Errors(z.Item("ROW") * 10 + 1)
             Next
         Else
+            readZvit.Close()
             If TP = 2 Then
                 comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                 comZvit.Parameters.AddWithValue("?", TN & ZV & "1" & YR & Strings.Right("00" & MN, 2))
@@ -145,6 +147,7 @@ Partial Public Class J01001
                 comZvit.Parameters.AddWithValue("?", TN & ZV & "2" & YR & Strings.Right("00" & MN, 2))
                 readZvit = comZvit.ExecuteReader
                 If readZvit.HasRows = False Then
+                    readZvit.Close()
                     comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                     comZvit.Parameters.AddWithValue("?", TN & ZV & "1" & YR & Strings.Right("00" & MN, 2))
                     readZvit = comZvit.ExecuteReader
@@ -177,6 +180,7 @@ Partial Public Class J01001
             readZvit = comZvit.ExecuteReader
 
             If readZvit.HasRows = False Then
+                readZvit.Close()
                 comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                 comZvit.Parameters.AddWithValue("?", TN & "31" & YR & Strings.Right("00" & I, 2))
                 readZvit = comZvit.ExecuteReader
@@ -189,6 +193,7 @@ Partial Public Class J01001
                 Next
                 Exit For
             End If
+            readZvit.Close()
         Next
         readZvit.Close()
     End Sub
