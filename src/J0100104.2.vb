@@ -82,9 +82,9 @@ Partial Public Class J0100104
         ' Enter is suppressed so it moves like Tab instead of reaching the box.
         If e.KeyValue = 13 Then e.SuppressKeyPress = True
         If e.KeyValue = 13 Or e.KeyValue = 9 Then
-            ' On the row's last column (5 for rows above 15, 6 otherwise), move to column 1 of the
-            ' next row: txt156 goes to Pole(16,1), txt213 to Pole(21,4).
-            If Strings.Right(sender.name, 1) = IIf(num(Mid(sender.name, 4, 2), 2) > 15, 5, 6) Then
+            ' On the row's last column (5 for rows above 15 without a sixth cell, 6 otherwise), move
+            ' to column 1 of the next row: txt156 goes to Pole(16,1), txt213 to Pole(21,4).
+            If Strings.Right(sender.name, 1) = IIf(num(Mid(sender.name, 4, 2), 2) > 15 And Pole(CInt(Mid(sender.name, 4, 2)), 6) Is Nothing, 5, 6) Then
                 Pole(CInt(Mid(sender.name, 4, 2)) + 1, 1).Focus()
             Else
                 ' If the target cell does not exist, Focus raises an error that On Error Resume
