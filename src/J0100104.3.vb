@@ -140,7 +140,7 @@ Partial Public Class J0100104
         Dim d As Integer = SNDRName Mod 10
         Dim s3 As String = Pole(c, d).Text
         ToolStripStatusLabel1.ForeColor = Color.Green
-        If c > 0 And c < 5 And d < 7 Then 'Интерактив проверок приложения1
+        If c > 0 And c < 6 And d < 7 Then 'Интерактив проверок приложения1
             Pole(c, d).BackColor = Color.White
             Pole(c, d).ForeColor = Color.Black
             If Len(Pole(c, 2).Text) > 0 Then
@@ -166,6 +166,7 @@ Partial Public Class J0100104
                                 Errors = Pole(c, d).Text & " - " & Strings.Left(rw("NU"), 66) & "..."
                             Next
                         End If
+                        readZvit.Close()
                 End Select
             End If
         ElseIf c > 5 And c < 16 Then
