@@ -33,7 +33,7 @@ Partial Public Class J0100104
             If IsNothing(Pole(0, jj)) Then
                 cmd.CommandText = cmd.CommandText & (IIf(jj = 1, ",'", "','"))
             Else
-                cmd.CommandText = cmd.CommandText & (IIf(jj = 1, ",'", "','")) & Mid(Quot(Pole(0, jj).Text), 1, 50)
+                cmd.CommandText = cmd.CommandText & (IIf(jj = 1, ",'", "','")) & Quot(Mid(Pole(0, jj).Text, 1, 50))
             End If
         Next
         cmd.CommandText = cmd.CommandText & "')"
@@ -51,15 +51,15 @@ Partial Public Class J0100104
                         ' comma-quote before it.
                         cmd.CommandText = cmd.CommandText & (IIf(i * jj = 1, ",'", "','"))
                     Else
-                        cmd.CommandText = cmd.CommandText & (IIf(i * jj = 1, ",'", "','")) & Mid(Quot(Pole(nn * 3 + i, jj).Text), 1, 50)
+                        cmd.CommandText = cmd.CommandText & (IIf(i * jj = 1, ",'", "','")) & Quot(Mid(Pole(nn * 3 + i, jj).Text, 1, 50))
                     End If
                 Next
                 ' Column 2 may exceed 50 characters. Characters 51 to 200 go into three more
                 ' 50-character values.
                 If Not IsNothing(Pole(nn * 3 + i, 2)) Then
-                    cmd.CommandText = cmd.CommandText & "','" & Mid(Quot(Pole(nn * 3 + i, 2).Text), 51, 50)
-                    cmd.CommandText = cmd.CommandText & "','" & Mid(Quot(Pole(nn * 3 + i, 2).Text), 101, 50)
-                    cmd.CommandText = cmd.CommandText & "','" & Mid(Quot(Pole(nn * 3 + i, 2).Text), 151, 50)
+                    cmd.CommandText = cmd.CommandText & "','" & Quot(Mid(Pole(nn * 3 + i, 2).Text, 51, 50))
+                    cmd.CommandText = cmd.CommandText & "','" & Quot(Mid(Pole(nn * 3 + i, 2).Text, 101, 50))
+                    cmd.CommandText = cmd.CommandText & "','" & Quot(Mid(Pole(nn * 3 + i, 2).Text, 151, 50))
                 Else
                     ' Three empty values keep the column count when there is no control.
                     cmd.CommandText = cmd.CommandText & "',''" & ",''" & ",'"

@@ -167,7 +167,8 @@ Public Class J01001Tests
     <Fact>
     Public Sub J0100104_SavesReopensAndWritesFiles()
         Dim frm As FreeZvit.J0100104 = Open(1, 2026, 4, Today)
-        Dim adr As String = "м. Полтава, вулиця Соборності, будинок 1, квартира 25, під'їзд 2"
+        ' The apostrophe is the 50th character, the last of the first stored chunk.
+        Dim adr As String = "м. Полтава, вулиця Соборності, буд. 1, кв. 2, під'їзд 2"
         Fill(frm, "txt013", "120000")
         Fill(frm, "txt061", "3")
         Fill(frm, "txt062", adr)
