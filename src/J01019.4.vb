@@ -91,6 +91,7 @@ Partial Public Class J01019
                 End If
             Next
         Else
+            readZvit.Close()
             If TP > 1 Then
                 comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                 ' The key is 18 characters: the first 11 of GUIDzv, a type digit, the 4-digit year
@@ -98,10 +99,12 @@ Partial Public Class J01019
                 comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 11) & 3 & YR & Microsoft.VisualBasic.Right("00" & MN, 2))
                 readZvit = comZvit.ExecuteReader
                 If Not readZvit.HasRows Then
+                    readZvit.Close()
                     comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                     comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 11) & 2 & YR & Microsoft.VisualBasic.Right("00" & MN, 2))
                     readZvit = comZvit.ExecuteReader
                     If Not readZvit.HasRows Then
+                        readZvit.Close()
                         comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                         comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 11) & 1 & YR & Microsoft.VisualBasic.Right("00" & MN, 2))
                         readZvit = comZvit.ExecuteReader
@@ -140,6 +143,7 @@ Partial Public Class J01019
                 End If
             End If
         End If
+        readZvit.Close()
         ' For CN 0 and TP 1, the decision fields come from the previous month's row 1. If that
         ' month has no rows at all, month 4 of the previous year is used.
         If CN = 0 And TP = 1 Then
