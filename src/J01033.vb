@@ -361,10 +361,12 @@ Public Class J01033
                                         Mid(GUIDzv, 1, 10) & ZV & 3 & YR & n.ToString("00") & "';", dbZvit)
             readZvit = comZvit.ExecuteReader()
             If Not readZvit.HasRows Then
+                readZvit.Close()
                 comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)='" & _
                                        Mid(GUIDzv, 1, 10) & ZV & 2 & YR & n.ToString("00") & "';", dbZvit)
                 readZvit = comZvit.ExecuteReader()
                 If Not readZvit.HasRows Then
+                    readZvit.Close()
                     comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)='" & _
                                        Mid(GUIDzv, 1, 10) & ZV & 1 & YR & n.ToString("00") & "';", dbZvit)
                     readZvit = comZvit.ExecuteReader()
@@ -444,6 +446,7 @@ Public Class J01033
                         End Select
                     End If
                 Next
+                readZvit.Close()
                 Exit For
             End If
             readZvit.Close()
@@ -485,10 +488,12 @@ Public Class J01033
                                    Mid(GUIDzv, 1, 10) & ZV & 3 & YR & Strings.Right("00" & MN, 2) & "';", dbZvit)
                 readZvit = comZvit.ExecuteReader()
                 If Not readZvit.HasRows Then
+                    readZvit.Close()
                     comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)='" & _
                                                      Mid(GUIDzv, 1, 10) & ZV & 2 & YR & Strings.Right("00" & MN, 2) & "';", dbZvit)
                     readZvit = comZvit.ExecuteReader()
                     If Not readZvit.HasRows Then
+                        readZvit.Close()
                         comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)='" & _
                                        Mid(GUIDzv, 1, 10) & ZV & 1 & YR & Strings.Right("00" & MN, 2) & "';", dbZvit)
                         readZvit = comZvit.ExecuteReader()
@@ -543,6 +548,7 @@ Public Class J01033
                 End If
 
                 If MN = 4 And txt3gr91.Text = "" Then
+                    readZvit.Close()
                     comZvit = New OleDb.OleDbCommand("SELECT * FROM ZVREG where TIN='" & TN & "' " & _
                                     "AND ZV=3 AND PERIOD<4 AND RIK=" & YR & ";", dbZvit)
                     readZvit = comZvit.ExecuteReader()
@@ -698,8 +704,10 @@ Public Class J01033
     Private Sub txt3gr91_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt3gr91.TextChanged
         If cmbStavka.SelectedIndex = 0 Then
             t2t4(2) = num(Pole(9, 1).Text, 2)
+            t2t4(1) = 0
         Else
             t2t4(1) = num(Pole(9, 1).Text, 2)
+            t2t4(2) = 0
         End If
 
         ' Typed previous income goes wholly into the current rate's bucket, and the tax declared
