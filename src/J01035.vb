@@ -171,10 +171,12 @@ Public Class J01035
         comZvit.Parameters.AddWithValue("@key", "00" & TN & ZV & 3 & YR & Strings.Right("00" & MN - 1, 2))
         readZvit = comZvit.ExecuteReader
         If readZvit.HasRows = 0 Then
+            readZvit.Close()
             comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
             comZvit.Parameters.AddWithValue("@key", "00" & TN & ZV & 2 & YR & Strings.Right("00" & MN - 1, 2))
             readZvit = comZvit.ExecuteReader
             If readZvit.HasRows = 0 Then
+                readZvit.Close()
                 comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                 comZvit.Parameters.AddWithValue("@key", "00" & TN & ZV & 1 & YR & Strings.Right("00" & MN - 1, 2))
                 readZvit = comZvit.ExecuteReader
@@ -217,14 +219,17 @@ Public Class J01035
             Next
         Else
             If TP = 2 Or TP = 3 Then
+                readZvit.Close()
                 comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                 comZvit.Parameters.AddWithValue("@key", "00" & TN & ZV & 3 & YR & Strings.Right("00" & MN, 2))
                 readZvit = comZvit.ExecuteReader
                 If readZvit.HasRows = 0 Then
+                    readZvit.Close()
                     comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                     comZvit.Parameters.AddWithValue("@key", "00" & TN & ZV & 2 & YR & Strings.Right("00" & MN, 2))
                     readZvit = comZvit.ExecuteReader
                     If readZvit.HasRows = 0 Then
+                        readZvit.Close()
                         comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                         comZvit.Parameters.AddWithValue("@key", "00" & TN & ZV & 1 & YR & Strings.Right("00" & MN, 2))
                         readZvit = comZvit.ExecuteReader
