@@ -78,6 +78,8 @@ Partial Public Class J01081
 
         End If
 
+        readZvit.Close()
+
         poleChange = True
 
         If MN = 4 Then
@@ -88,6 +90,7 @@ Partial Public Class J01081
             readZvit = comZvit.ExecuteReader
 
             If readZvit.HasRows Then ZVyear = False Else ZVyear = True
+            readZvit.Close()
         Else : ZVyear = False
         End If
 
