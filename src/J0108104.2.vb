@@ -97,6 +97,7 @@ Partial Public Class J0108104
                 End If
             Next
         End If
+        readZvit.Close()
 
         ' poleChange is cleared whenever a field gains focus and set again by any key other than
         ' Enter or Tab.
@@ -112,6 +113,7 @@ Partial Public Class J0108104
             Else
                 ZVyear = True
             End If
+            readZvit.Close()
         Else
             ZVyear = False
         End If
