@@ -75,7 +75,7 @@ Partial Public Class J0108104
         Next
         ' txtRish is stored as ten 50-character chunks, so only the first 500 characters are kept.
         For i = 21 To 30
-            cmd.CommandText = cmd.CommandText & "','" & Mid(Quot(txtRish.Text), (i - 21) * 50 + 1, 50)
+            cmd.CommandText = cmd.CommandText & "','" & Quot(Mid(txtRish.Text, (i - 21) * 50 + 1, 50))
         Next
         cmd.CommandText = cmd.CommandText & "')"
         cmd.ExecuteNonQuery()

@@ -87,7 +87,8 @@ Public Class J01081Tests
         Type(f, f.R0203G5, "300")
         Assert.Equal("300", f.R00121G3.Text)
         f.chk6.Checked = True
-        f.txtRish.Text = "Рішення 1"
+        ' The apostrophe is the 50th character, the last of the first stored chunk.
+        f.txtRish.Text = "Рішення 1 від 20.04.2018 про розстрочку сплати, п'ятниця"
         f.Button1.PerformClick()
         f.Dispose()
         f = New J0108104
@@ -95,7 +96,7 @@ Public Class J01081Tests
         Assert.Equal("300", f.R0203G5.Text)
         Assert.Equal("300", f.R00121G3.Text)
         Assert.True(f.chk6.Checked)
-        Assert.Equal("Рішення 1", f.txtRish.Text)
+        Assert.Equal("Рішення 1 від 20.04.2018 про розстрочку сплати, п'ятниця", f.txtRish.Text)
         f.Dispose()
     End Sub
 
