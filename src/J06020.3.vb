@@ -72,10 +72,12 @@ Partial Public Class J06020
         Else
             ' Runs only when no saved report exists for GUIDzv. Looks for another report of the
             ' same year whose key has 1 in place of the 12th character.
+            readZvit.Close()
             comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,16)=? order by row;", dbZvit) : comZvit.Parameters.AddWithValue("GUIDzv", Mid(GUIDzv, 1, 11) & 1 & YR) : readZvit = comZvit.ExecuteReader 'код попереднього звіту для перенесення чи редагування (переведення з орендної у грошову або навпаки)
             If readZvit.HasRows = False Then
                 ' Falls back to the previous year's report of type ZV. Sorting by GUIDzv keeps
                 ' each report's rows together so the loop below can stop at the first change.
+                readZvit.Close()
                 comZvit = New OleDb.OleDbCommand("SELECT * FROM ZV where left(GUIDzv,16)=? order by GUIDzv, row;", dbZvit) : comZvit.Parameters.AddWithValue("GUIDzv", Mid(GUIDzv, 1, 10) & ZV & 1 & YR - 1) : readZvit = comZvit.ExecuteReader 'код попереднього звіту для перенесення чи редагування (переведення з орендної у грошову або навпаки)
                 If readZvit.HasRows Then
                     Dim tmpGUID As String = ""
