@@ -177,7 +177,7 @@ Partial Public Class J06020
                         End If
                     End If
                 Case 6
-                    If Not IsNumeric(Strings.Left(VAL, 10)) Or Not IsNumeric(Mid(VAL, 12, 2)) Or Not IsNumeric(Mid(VAL, 15, 3)) Or Not IsNumeric(Strings.Right(VAL, 4)) Or Mid(VAL, 11, 1) <> ":" Or Mid(VAL, 14, 1) <> ":" Or Mid(VAL, 18, 1) <> ":" Then
+                    If Len(VAL) <> 22 Or Not IsNumeric(Strings.Left(VAL, 10)) Or Not IsNumeric(Mid(VAL, 12, 2)) Or Not IsNumeric(Mid(VAL, 15, 3)) Or Not IsNumeric(Strings.Right(VAL, 4)) Or Mid(VAL, 11, 1) <> ":" Or Mid(VAL, 14, 1) <> ":" Or Mid(VAL, 18, 1) <> ":" Then
                         TxtBox.BackColor = Color.Yellow
                         Errors = "Невірний формат (xxxxxxxxxx:xx:xxx:xxxx) (10:2:3:4 цифри)"
                     Else
