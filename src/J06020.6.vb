@@ -69,7 +69,7 @@ Partial Public Class J06020
 
         cmd.CommandText = "INSERT INTO Zv VALUES ('" & GUIDzv & "'," & 9999
         For i = 1 To 30
-            cmd.CommandText = cmd.CommandText & IIf(i = 1, ",'", "','") & Mid(Quot(Dopovnenna), 50 * (i - 1) + 1, 50)
+            cmd.CommandText = cmd.CommandText & IIf(i = 1, ",'", "','") & Quot(Mid(Dopovnenna, 50 * (i - 1) + 1, 50))
         Next
         cmd.CommandText = cmd.CommandText & "')"
         cmd.ExecuteNonQuery()
@@ -235,8 +235,10 @@ Partial Public Class J06020
         cmbDPI.Items.Add(cDPI)
         Errors((Zem * 1500 + 1) * 100 + 1)
 
+        Dim koatuu As Decimal
+        Decimal.TryParse(txtKOATUU.Text, koatuu)
         comRee = New OleDbCommand("SELECT b.OZNBD,a.name FROM D_11city a, D_raj_00 b" & _
-                                  " where a.C_TERRIT='" & CStr(CDec(txtKOATUU.Text)) & _
+                                  " where a.C_TERRIT='" & CStr(koatuu) & _
                                   "' and a.c_region=b.c_reg and a.c_distr=b.c_raj;", dbSpr)
         readZvit = comRee.ExecuteReader()
         If readZvit.HasRows Then
@@ -288,7 +290,7 @@ Partial Public Class J06020
 
         Dim i, j, lc, col As Integer
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         nPath = OpenFileDialog1.SafeFileName
         sPath = OpenFileDialog1.FileName
         str = Microsoft.VisualBasic.Left(sPath, Len(sPath) - Len(nPath))
@@ -300,8 +302,8 @@ Partial Public Class J06020
             Try
                 Dim line As String = sr.ReadLine()
 
-                For i = 1 To pans(Zem) * 15
-                    For j = 1 To 13
+                For i = Zem * 1500 + 1 To Zem * 1500 + pans(Zem) * 15
+                    For j = 1 To 14
                         Pole(i, j) = ""
                     Next
                 Next
@@ -331,7 +333,7 @@ Partial Public Class J06020
 
                         If PoleIndexValid(Zem * 1500 + i, j) Then
                             If pans(Zem) = 0 Then LoadPanel()
-                            If pans(Zem) < (Zem * 1500 + i - 1) \ 15 + 1 Then pans(Zem) = (Zem * 1500 + i - 1) \ 15 + 1
+                            If pans(Zem) < (i - 1) \ 15 + 1 Then pans(Zem) = (i - 1) \ 15 + 1
                             Application.DoEvents()
                         End If
 
