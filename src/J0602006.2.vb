@@ -27,7 +27,7 @@ Partial Public Class J0602006
         ' IIf evaluates both branches, so Form1.lstRee and Form3.List1 are both read whatever
         ' FZVIT is.
         lblTin.Text = Trim(IIf(FZVIT, Form1.lstRee.Text, Form3.List1.Text))
-        If Len(lblTin.Text) > 71 Then lblTin.Text = Strings.Left(lblTin.Text, 90) & "..."
+        If Len(lblTin.Text) > 71 Then lblTin.Text = Strings.Left(lblTin.Text, 71) & "..."
         ' These calls run before scaling, so the controls they create or show are resized too.
         LoadPanel() : Loading() : Call ShowPanel(1, 1, 1)
         If TP = 3 Then Me.cmbType.Enabled = False
