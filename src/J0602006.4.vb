@@ -192,6 +192,10 @@ Partial Public Class J0602006
                 If k = 8 And Pole(i, 8) <> "" Then Pole(i, 7) = ""
 
                 If k = 7 Or k = 8 Or k = 9 Or k = 10 Or k = 11 Or k = 13 Or k = 14 Or k = 15 Then
+                    If Zem = 0 Then
+                        If k = 9 And num(Pole(i, 9), 2) <> 0 Then Pole(i, 10) = ""
+                        If k = 10 And num(Pole(i, 10), 2) <> 0 Then Pole(i, 9) = ""
+                    End If
                     ' Column 14 is area (column 7, else 8) times base (column 9 if positive, else
                     ' 10) times the column 11 rate over 100, rounded to 2 places, then times the
                     ' column 13 share over 100. Example: 2.0000 × 1000.00 × 1.000000 / 100 =
@@ -208,10 +212,6 @@ Partial Public Class J0602006
                     End If
 
                     If Not IsNumeric(Pole(i, k)) Then Pole(i, k) = ""
-                    If Zem = 0 Then
-                        If k = 9 And num(Pole(i, 9), 2) <> 0 Then Pole(i, 10) = ""
-                        If k = 10 And num(Pole(i, 10), 2) <> 0 Then Pole(i, 9) = ""
-                    End If
                     Itog("")
                 End If
             Else
