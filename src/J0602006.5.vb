@@ -215,7 +215,7 @@ Partial Public Class J0602006
                 Case 5
                     ' The required layout is 10:2:3:4 digits with colons at positions 11, 14 and
                     ' 18.
-                    If Not IsNumeric(Strings.Left(S, 10)) Or Not IsNumeric(Mid(S, 12, 2)) Or Not IsNumeric(Mid(S, 15, 3)) Or Not IsNumeric(Strings.Right(S, 4)) Or Mid(S, 11, 1) <> ":" Or Mid(S, 14, 1) <> ":" Or Mid(S, 18, 1) <> ":" Then
+                    If Len(S) <> 22 Or Not IsNumeric(Strings.Left(S, 10)) Or Not IsNumeric(Mid(S, 12, 2)) Or Not IsNumeric(Mid(S, 15, 3)) Or Not IsNumeric(Strings.Right(S, 4)) Or Mid(S, 11, 1) <> ":" Or Mid(S, 14, 1) <> ":" Or Mid(S, 18, 1) <> ":" Then
                         TextBox1.BackColor = Color.Yellow
                         Er = "Невірний формат (xxxxxxxxxx:xx:xxx:xxxx) (10:2:3:4 цифри)"
                     Else
@@ -287,13 +287,13 @@ L0:
         Else
             txtNUM.BackColor = Color.White
         End If
-        If tNm.Text <> "" AndAlso (num(tNd.Text, 2) < 1 Or num(tNd.Text, 2) > 31) Then
+        If tNm.Text <> "" AndAlso (num(tNd.Text, 2) < 1 Or num(tNd.Text, 2) > If(num(tNm.Text, 2) >= 1 And num(tNm.Text, 2) <= 12, Date.DaysInMonth(YR, CInt(num(tNm.Text, 0))), 31)) Then
             tNd.BackColor = Color.Yellow
             Er = "Помилкове значення дня місяця"
         Else
             tNd.BackColor = Color.White
         End If
-        If tUm.Text <> "" AndAlso (num(tUd.Text, 2) < 1 Or num(tUd.Text, 2) > 31) Then
+        If tUm.Text <> "" AndAlso (num(tUd.Text, 2) < 1 Or num(tUd.Text, 2) > If(num(tUm.Text, 2) >= 1 And num(tUm.Text, 2) <= 12, Date.DaysInMonth(YR, CInt(num(tUm.Text, 0))), 31)) Then
             tUd.BackColor = Color.Yellow
             Er = "Помилкове значення дня місяця"
         Else
