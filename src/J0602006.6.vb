@@ -61,11 +61,11 @@ Partial Public Class J0602006
         Next j
         cmd.CommandText = cmd.CommandText + "')"
         cmd.ExecuteNonQuery()
-        ' Row 9999 stores the text in 30 chunks of 50 characters. Text past 1500 characters of the
-        ' Quot result is not kept.
+        ' Row 9999 stores the text in 30 chunks of 50 characters. Text past 1500 characters is not
+        ' kept.
         cmd.CommandText = "INSERT INTO Zv VALUES ('" & GUIDzv & "',9999"
         For i = 1 To 30
-            cmd.CommandText = cmd.CommandText & IIf(i = 1, ",'", "','") & Mid(Quot(Dopovnenna), 50 * (i - 1) + 1, 50)
+            cmd.CommandText = cmd.CommandText & IIf(i = 1, ",'", "','") & Quot(Mid(Dopovnenna, 50 * (i - 1) + 1, 50))
         Next i
         cmd.CommandText = cmd.CommandText + "')"
         cmd.ExecuteNonQuery()
@@ -235,7 +235,7 @@ Partial Public Class J0602006
         cmbDPI.Items.Clear()
         cmbDPI.Items.Add(cDPI)
         Label1.Text = Errors((Zem * 1500 + 1) * 100 + 1)
-        comRee = New OleDb.OleDbCommand("SELECT b.OZNBD,a.name FROM D_11city a, D_raj_00 b where a.C_TERRIT='" & CDec(txtKOATUU.Text) & "' and a.c_region=b.c_reg and a.c_distr=b.c_raj;", dbSpr)
+        comRee = New OleDb.OleDbCommand("SELECT b.OZNBD,a.name FROM D_11city a, D_raj_00 b where a.C_TERRIT='" & CDec(Val(txtKOATUU.Text)) & "' and a.c_region=b.c_reg and a.c_distr=b.c_raj;", dbSpr)
         readZvit = comRee.ExecuteReader
         If readZvit.HasRows Then
             For Each SprR In readZvit
