@@ -9,7 +9,7 @@ Partial Public Class J0602006
     Private Sub mnuImpXML_Click(sender As System.Object, e As System.EventArgs) Handles mnuImpXml.Click
         Dim Fname, Ffile As String
         Dim s As String
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         Fname = OpenFileDialog1.SafeFileName
         Ffile = OpenFileDialog1.FileName
         ' Keeps only the folder part of the path, including its trailing separator.
@@ -24,8 +24,8 @@ Partial Public Class J0602006
                 s = sr.ReadLine
 
                 ' Clears 15 rows per allocated panel before the count is reset to 1.
-                For i = 1 To pans(Zem) * 15
-                    For j = 1 To 13
+                For i = Zem * 1500 + 1 To Zem * 1500 + pans(Zem) * 15
+                    For j = 1 To 15
                         Pole(i, j) = ""
                     Next
                 Next
@@ -57,7 +57,7 @@ Partial Public Class J0602006
                         If pans(Zem) = 0 Then LoadPanel()
                         ' Grows the panel count to hold row i, e.g. Zem = 0, i = 16 gives (15 \
                         ' 15) + 1 = 2 panels.
-                        If pans(Zem) < (Zem * 1500 + i - 1) \ 15 + 1 Then pans(Zem) = (Zem * 1500 + i - 1) \ 15 + 1
+                        If pans(Zem) < (i - 1) \ 15 + 1 Then pans(Zem) = (i - 1) \ 15 + 1
                         Application.DoEvents()
                         n = num(Replace(Replace(Mid(s, InStr(s, "<") + 9, 2), "D", ""), "S", ""), 0) - 1
 
