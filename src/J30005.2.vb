@@ -54,7 +54,7 @@ Partial Public Class J30005
                     Pole(Mid(sender.name, 4, 1), CInt(Microsoft.VisualBasic.Right(sender.name, 2)) + 1).Focus()
                 End If
             Else
-                Pole(Mid(sender.name, 4, 1), CInt(Microsoft.VisualBasic.Right(sender.name, 2)) - 1).Focus()
+                Pole(Mid(sender.name, 4, 1), CInt(Microsoft.VisualBasic.Right(sender.name, 2)) + 1).Focus()
             End If
 
         Else
