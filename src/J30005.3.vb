@@ -71,12 +71,12 @@ Partial Public Class J30005
                     er = "Дата більша звітного року"
                 End If
             End If
-            If Pole(iRow, 1).Text = Pole(iRow, 3).Text Then
+            If Pole(iRow, 1).Text <> "" AndAlso Pole(iRow, 1).Text = Pole(iRow, 3).Text Then
                 Pole(iRow, 1).ForeColor = Color.Red
                 Pole(iRow, 3).ForeColor = Color.Red
                 er = "Період на спрощеній системі = періоду на загальній"
             End If
-            If Pole(iRow, 2).Text = Pole(iRow, 4).Text Then
+            If Pole(iRow, 2).Text <> "" AndAlso Pole(iRow, 2).Text = Pole(iRow, 4).Text Then
                 Pole(iRow, 2).ForeColor = Color.Red
                 Pole(iRow, 4).ForeColor = Color.Red
                 er = "Період на спрощеній системі = періоду на загальній"
@@ -206,7 +206,7 @@ Partial Public Class J30005
                         End If
                         Pole(i, 13).Text = to_num(CStr(num(Pole(i, 13).Text, 2) + num(Pole(i, j).Text, 2)), 2)
                     Else
-                        If j <> 4 Then Pole(i, j).Text = ""
+                        If i <> 4 Then Pole(i, j).Text = ""
                     End If
                 Next
             End If
