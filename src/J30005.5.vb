@@ -143,7 +143,7 @@ Partial Public Class J30005
             If Not Pole(6, 4).Text = "" AndAlso Not CDate(Pole(6, 4).Text) = DateSerial(YR, 12, 31) AndAlso CDate(Pole(6, 2).Text) = DateAdd(DateInterval.Day, -1, CDate(Pole(6, 3).Text)) Then
                 Pole(6, 17).Text = DateAdd(DateInterval.Day, 1, CDate(Pole(6, 4).Text))
                 Pole(6, 18).Text = DateSerial(YR, 12, 31)
-            ElseIf Not Pole(6, 3).Text = "" AndAlso Not CDate(Pole(6, 4).Text) = DateSerial(YR, 12, 31) AndAlso Not CDate(Pole(6, 3).Text) = DateSerial(YR, 1, 1) AndAlso CDate(Pole(6, 2).Text) = DateAdd(DateInterval.Day, -1, CDate(Pole(6, 3).Text)) Then
+            ElseIf Not Pole(6, 3).Text = "" AndAlso Not Pole(6, 4).Text = "" AndAlso Not CDate(Pole(6, 4).Text) = DateSerial(YR, 12, 31) AndAlso Not CDate(Pole(6, 3).Text) = DateSerial(YR, 1, 1) AndAlso CDate(Pole(6, 2).Text) = DateAdd(DateInterval.Day, -1, CDate(Pole(6, 3).Text)) Then
                 Pole(6, 17).Text = DateAdd(DateInterval.Day, 1, CDate(Pole(6, 4).Text))
                 Pole(6, 18).Text = DateSerial(YR, 12, 31)
             Else
