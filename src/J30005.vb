@@ -82,7 +82,7 @@ Partial Public Class J30005
                             ch05.Checked = True
                         End If
 
-                        comRee = New OleDbCommand("SELECT * FROM r21edpodat WHERE TIN=? AND DATA_SV<#12/31/" & CStr(YR) & "# AND DATA_K>#1/1/" & CStr(YR) & "# order by DATA_SV;", dbRee)
+                        comRee = New OleDbCommand("SELECT * FROM r21edpodat WHERE TIN=? AND DATA_SV<=#12/31/" & CStr(YR) & "# AND DATA_K>=#1/1/" & CStr(YR) & "# order by DATA_SV;", dbRee)
                         comRee.Parameters.AddWithValue("@TIN", TN)
                         readZvit = comRee.ExecuteReader
 
@@ -238,6 +238,7 @@ Partial Public Class J30005
 
             If TP = 2 Then
                 'цикл помесячных з/в за предыдущий месяц
+                readZvit.Close()
                 comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                 ' The key is matched on its first 18 characters, with MN zero-padded to two
                 ' digits, e.g. 3 becomes "03".
@@ -278,6 +279,7 @@ Partial Public Class J30005
             readZvit = comZvit.ExecuteReader
 
             If Not readZvit.HasRows Then
+                readZvit.Close()
                 comZvit = New OleDbCommand("SELECT distinct * FROM ZV where left(GUIDzv,18)=? AND (ROW=101 or ROW=102);", dbZvit)
                 comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 10) & CStr(41) & CStr(YR) & "04")
                 readZvit = comZvit.ExecuteReader
