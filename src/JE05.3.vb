@@ -29,6 +29,7 @@ Partial Public Class JE05
             mzpM(rows("MN")) = rows("ZN")
             mpmM(rows("MN")) = rows("PM")
         Next
+        readZvit.Close()
         For M As Integer = 1 To 12
             ' The rate is "34,70" for years before 2016 and "22" from 2016 on.
             Pole(3, M).Text = to_num(IIf(YR < 2016, "34,70", "22"), 2)
@@ -49,13 +50,14 @@ Partial Public Class JE05
                     ' Date literals are month/day/year; for M=2, YR=2016 the bounds are
                     ' #2/29/2016# and #2/1/2016#. A record overlapping month M fills row 2 with
                     ' that month's value.
-                    comRee = New OleDbCommand("SELECT * FROM r21edpodat WHERE TIN=? AND DATA_SV<#" & M & "/" & Date.DaysInMonth(YR, M) & "/" & YR &
-                    "# AND DATA_K>#" & M & "/1/" & YR & "#;", dbRee)
+                    comRee = New OleDbCommand("SELECT * FROM r21edpodat WHERE TIN=? AND DATA_SV<=#" & M & "/" & Date.DaysInMonth(YR, M) & "/" & YR &
+                    "# AND DATA_K>=#" & M & "/1/" & YR & "#;", dbRee)
                     comRee.Parameters.AddWithValue("@TIN", TN)
                     readRee = comRee.ExecuteReader
                     If readRee.HasRows Then
                         Pole(2, M).Text = to_num(mzpM(M), 2)
                     Else
+                        readRee.Close()
                         ' Otherwise a registration open at any point in month M sets row 1 to
                         ' zero, and no registration leaves it blank.
                         comRee = New OleDbCommand("SELECT * FROM r21taxpay WHERE TIN=? AND D_REG_STI<=#" & M & "/" & Date.DaysInMonth(YR, M) & "/" & YR & "# AND (isnull(D_ZAKR_STI) or D_ZAKR_STI>=#" & M & "/1/" & YR & "#);", dbRee)
@@ -67,6 +69,7 @@ Partial Public Class JE05
                             Pole(1, M).Text = ""
                         End If
                     End If
+                    readRee.Close()
                 End If
             End If
         Next
@@ -93,6 +96,7 @@ Partial Public Class JE05
                 Next
             Next
         Else
+            readZvit.Close()
             If TP = 2 Then
                 comZvit = New OleDbCommand("SELECT * FROM ZV where left(GUIDzv,18)=?;", dbZvit)
                 ' The 18-character prefix ends in YR and a two-digit MN, e.g. MN=3 gives "03".
@@ -121,6 +125,7 @@ Partial Public Class JE05
                 End If
             End If
         End If
+        readZvit.Close()
 
         For M As Integer = 1 To 12
             ' Months with a row 1 value but an empty row 7 are refilled.
@@ -138,6 +143,7 @@ Partial Public Class JE05
             comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 10) & 42 & YR & "04")
             readZvit = comZvit.ExecuteReader
             If readZvit.HasRows = False Then
+                readZvit.Close()
                 comZvit = New OleDbCommand("SELECT distinct * FROM ZV where left(GUIDzv,18)=? AND (ROW=101 or ROW=102);", dbZvit)
                 comZvit.Parameters.AddWithValue("@GUIDzv", Mid(GUIDzv, 1, 10) & 41 & YR & "04")
                 readZvit = comZvit.ExecuteReader
@@ -149,6 +155,7 @@ Partial Public Class JE05
                 Next
                 tmpIsDekl = True
             End If
+            readZvit.Close()
         End If
 
     End Sub
