@@ -13,7 +13,7 @@ Partial Public Class JE05
     Private Sub formFile5(Optional NoPrn As Boolean = True)
         Dim tmpstr As String
         Dim inti, intj, intl As Integer
-        On Error Resume Next
+        On Error GoTo On_Error_Fail
         Dim tmppath As String = Application.StartupPath & IIf(NoPrn, "\send", "\output")
         Dim sw As IO.StreamWriter
         Dim namePart(3) As String
@@ -50,6 +50,8 @@ Partial Public Class JE05
             End If
         Next
 On_Error_Resume_Next:
+        On Error GoTo -1
+        On Error GoTo On_Error_Fail
 
         ' With the values above this gives E05T00I.xml. The schema name in the root tag is built
         ' the same way.
@@ -74,8 +76,8 @@ On_Error_Resume_Next:
         sw.WriteLine("  <PAGE>")
         sw.WriteLine("   <HEADER>")
         sw.WriteLine(to_nil("FIRM_EDRPOU", TN, 0, 4))
-        sw.WriteLine("    <FIRM_NAME>" & cNAME & "</FIRM_NAME>")
-        sw.WriteLine("    <FIRM_ADR>" & cZIP & ", " & nOBL & cAdr & "</FIRM_ADR>")
+        sw.WriteLine("    <FIRM_NAME>" & System.Security.SecurityElement.Escape(cNAME) & "</FIRM_NAME>")
+        sw.WriteLine("    <FIRM_ADR>" & System.Security.SecurityElement.Escape(cZIP & ", " & nOBL & cAdr) & "</FIRM_ADR>")
         sw.WriteLine("    <FIRM_PHON>" & cTel & "</FIRM_PHON>")
         sw.WriteLine(to_nil("DPACD_ST", cDPI, 0, 4))
         sw.WriteLine(to_nil("FORM_TYPE", TP, 0, 4))
@@ -98,7 +100,7 @@ On_Error_Resume_Next:
         sw.WriteLine(to_nil("NN_0", intj + intl, 0, 4))
         sw.WriteLine("   </TABLE>")
         sw.WriteLine("   <FOOTER>")
-        sw.WriteLine("    <FIRM_BOSS>" & sNAME & "</FIRM_BOSS>")
+        sw.WriteLine("    <FIRM_BOSS>" & System.Security.SecurityElement.Escape(sNAME) & "</FIRM_BOSS>")
         sw.WriteLine("   </FOOTER>")
         sw.WriteLine("  </PAGE>")
         sw.WriteLine(" </DECLARBODY>")
@@ -127,8 +129,8 @@ On_Error_Resume_Next:
             sw.WriteLine("  <PAGE>")
             sw.WriteLine("   <HEADER>")
             sw.WriteLine(to_nil("FIRM_EDRPOU", TN, 0, 4))
-            sw.WriteLine("    <LN>" & namePart(0) & "</LN>")
-            sw.WriteLine("    <NM>" & namePart(1) & "</NM>")
+            sw.WriteLine("    <LN>" & System.Security.SecurityElement.Escape(namePart(0)) & "</LN>")
+            sw.WriteLine("    <NM>" & System.Security.SecurityElement.Escape(namePart(1)) & "</NM>")
             sw.WriteLine(to_nil("FTN", namePart(2), 0, 4))
             ' The first list item gives 1. With no selection, the value is 0.
             If cOPF <> 910 And cOPF <> 81 Then sw.WriteLine("    <BUS_TYPE>" & (cmbType.SelectedIndex + 1) & "</BUS_TYPE>")
@@ -176,7 +178,7 @@ On_Error_Resume_Next:
             sw.WriteLine(to_nil("TSUM02", to_num(TotalSUM0102, 2), 0, 5))
             sw.WriteLine(to_nil("TSUM03", to_num(TotalSUM0103, 2), 0, 5))
             sw.WriteLine(to_nil("TSUM04", to_num(TotalSUM0104, 2), 0, 5))
-            sw.WriteLine("    <FIRM_BOSS>" & sNAME & "</FIRM_BOSS>")
+            sw.WriteLine("    <FIRM_BOSS>" & System.Security.SecurityElement.Escape(sNAME) & "</FIRM_BOSS>")
             sw.WriteLine("   </FOOTER>")
             sw.WriteLine("  </PAGE>")
             sw.WriteLine(" </DECLARBODY>")
@@ -206,8 +208,8 @@ On_Error_Resume_Next:
             sw.WriteLine("  <PAGE>")
             sw.WriteLine("   <HEADER>")
             sw.WriteLine(to_nil("FIRM_EDRPOU", TN, 0, 4))
-            sw.WriteLine("    <LN>" & namePart(0) & "</LN>")
-            sw.WriteLine("    <NM>" & namePart(1) & "</NM>")
+            sw.WriteLine("    <LN>" & System.Security.SecurityElement.Escape(namePart(0)) & "</LN>")
+            sw.WriteLine("    <NM>" & System.Security.SecurityElement.Escape(namePart(1)) & "</NM>")
             sw.WriteLine(to_nil("FTN", namePart(2), 0, 4))
             sw.WriteLine("    <PV_1>" & IIf(CheckBox1.Checked, 1, 0) & "</PV_1>")
             sw.WriteLine("    <PV_2>" & IIf(CheckBox2.Checked, 1, 0) & "</PV_2>")
@@ -241,7 +243,7 @@ On_Error_Resume_Next:
             sw.WriteLine(to_nil("TSUM02", to_num(TotalSUM0202, 2), 0, 5))
             sw.WriteLine(to_nil("TSUM03", to_num(TotalSUM0203, 2), 0, 5))
             sw.WriteLine(to_nil("TSUM04", to_num(TotalSUM0204, 2), 0, 5))
-            sw.WriteLine("    <FIRM_BOSS>" & sNAME & "</FIRM_BOSS>")
+            sw.WriteLine("    <FIRM_BOSS>" & System.Security.SecurityElement.Escape(sNAME) & "</FIRM_BOSS>")
             sw.WriteLine("   </FOOTER>")
             sw.WriteLine("  </PAGE>")
             sw.WriteLine(" </DECLARBODY>")
@@ -275,6 +277,11 @@ On_Error_Resume_Next:
                 If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & tmppath & "\\""")
             End If
         End If
+
+        Exit Sub
+On_Error_Fail:
+        If sw IsNot Nothing Then sw.Close()
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
 
     End Sub
 

@@ -124,6 +124,7 @@ Public Class JE05Tests
     Public Sub PensionFundGetsThePfzBefore2016()
         Open(2015)
         Typ(1, 1, "1000")
+        cNAME = "KOVALENKO & CO"
         f.Button2.PerformClick()
         Dim t1 As String = Unzip("16101" & TN & "ZZZZZ10032016*E05IF.pfz", "E05T01I.xml")
         Assert.Contains("<TIN>2876543211</TIN>", t1)
@@ -133,6 +134,7 @@ Public Class JE05Tests
         Dim t0 As String = Unzip("*E05IF.pfz", "E05T00I.xml")
         Assert.Contains("<PERIOD_YEAR>2015</PERIOD_YEAR>", t0)
         Assert.Contains("<N2_0>0</N2_0>", t0)
+        Assert.Contains("<FIRM_NAME>KOVALENKO &amp; CO</FIRM_NAME>", t0)
         Assert.Empty(Unzip("*E05IF.pfz", "E05T02I.xml"))
         f.Button5.PerformClick()
         Assert.Contains("<SUM01_1>75.65</SUM01_1>", Unzip("*E06IF.pfz", "E06T03I.xml"))
