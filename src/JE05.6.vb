@@ -44,8 +44,8 @@ Partial Public Class JE05
             YWriter.WriteLine("  <PERIOD_YEAR>" & YR & "</PERIOD_YEAR>")
             YWriter.WriteLine("  <DPI>" & nDPI & "</DPI>")
             YWriter.WriteLine("  <TIN>" & TN & "</TIN>")
-            YWriter.WriteLine("  <NAME>" & cNAME & "</NAME>")
-            YWriter.WriteLine("  <ADR>" & cZIP & ", " & nOBL & cAdr & "</ADR>")
+            YWriter.WriteLine("  <NAME>" & System.Security.SecurityElement.Escape(cNAME) & "</NAME>")
+            YWriter.WriteLine("  <ADR>" & System.Security.SecurityElement.Escape(cZIP & ", " & nOBL & cAdr) & "</ADR>")
             YWriter.WriteLine("  <DATA_FILL>" & FDate & "</DATA_FILL>")
 
             YWriter.WriteLine("   <TABLE>")
@@ -57,9 +57,9 @@ Partial Public Class JE05
                 YWriter.WriteLine(to_nil("MIN" & i, IIf(num(Pole(1, i).Text, 2) > 0, to_num(CStr(mzpM(i) * num(Pole(3, i).Text, 2) / 100), 2), 0), 0, 4))
                 tr_base = tr_base + (IIf(num(Pole(1, i).Text, 2) > 0, to_num(CStr(mzpM(i) * num(Pole(3, i).Text, 2) / 100), 2), 0))
                 YWriter.WriteLine(to_nil("NAR" & i, CStr(IIf(Pole(1, i).Text <> "", Pole(4, i).Text, 0)), 0, 4))
-                tr_nazn = tr_nazn + IIf(num(Pole(1, i).Text, 2) > 0, num(Pole(4, i).Text, 2), 0)
+                tr_nazn = tr_nazn + IIf(Pole(1, i).Text <> "", num(Pole(4, i).Text, 2), 0)
                 YWriter.WriteLine(to_nil("DOP" & i, CStr(IIf(Pole(1, i).Text <> "", Pole(5, i).Text, 0)), 0, 4))
-                tr_zaliz = tr_zaliz + IIf(num(Pole(1, i).Text, 2) > 0, num(Pole(5, i).Text, 2), 0)
+                tr_zaliz = tr_zaliz + IIf(Pole(1, i).Text <> "", num(Pole(5, i).Text, 2), 0)
             Next i
             YWriter.WriteLine("   </TABLE>")
 
@@ -84,6 +84,7 @@ Partial Public Class JE05
         Next FileNa
 
 fEndP0:
+        On Error GoTo 0
         Dim fname As String = cDoc & cDocSub & "0" & cDocVer & ".xml"
 
 
@@ -111,8 +112,8 @@ fEndP0:
 
         YWriter.WriteLine("   <HEADER>")
         YWriter.WriteLine(to_nil("FIRM_EDRPOU", TN, 0, 4))
-        YWriter.WriteLine("    <FIRM_NAME>" & cNAME & "</FIRM_NAME>")
-        YWriter.WriteLine("    <FIRM_ADR>" & cZIP & ", " & nOBL & cAdr & "</FIRM_ADR>")
+        YWriter.WriteLine("    <FIRM_NAME>" & System.Security.SecurityElement.Escape(cNAME) & "</FIRM_NAME>")
+        YWriter.WriteLine("    <FIRM_ADR>" & System.Security.SecurityElement.Escape(cZIP & ", " & nOBL & cAdr) & "</FIRM_ADR>")
         YWriter.WriteLine("    <FIRM_PHON>" & cTel & "</FIRM_PHON>")
         YWriter.WriteLine("    <DPACD_ST>" & cDPI & "</DPACD_ST>")
 
@@ -140,7 +141,7 @@ fEndP0:
         YWriter.WriteLine("   </TABLE>")
 
         YWriter.WriteLine("   <FOOTER>")
-        YWriter.WriteLine("    <FIRM_BOSS>" & sNAME & "</FIRM_BOSS>")
+        YWriter.WriteLine("    <FIRM_BOSS>" & System.Security.SecurityElement.Escape(sNAME) & "</FIRM_BOSS>")
 
         YWriter.WriteLine("   </FOOTER>")
         YWriter.WriteLine("  </PAGE>")
@@ -177,8 +178,8 @@ fEndP0:
 
         YWriter.WriteLine("   <HEADER>")
         YWriter.WriteLine(to_nil("FIRM_EDRPOU", TN, 0, 4))
-        YWriter.WriteLine("    <LN>" & FIO(0) & "</LN>")
-        YWriter.WriteLine("    <NM>" & FIO(1) & "</NM>")
+        YWriter.WriteLine("    <LN>" & System.Security.SecurityElement.Escape(FIO(0)) & "</LN>")
+        YWriter.WriteLine("    <NM>" & System.Security.SecurityElement.Escape(FIO(1)) & "</NM>")
 
         YWriter.WriteLine(to_nil("FTN", FIO(2), 0, 4))
         YWriter.WriteLine("    <ZO>35</ZO>")
@@ -213,7 +214,7 @@ fEndP0:
 
 
         YWriter.WriteLine("   <FOOTER>")
-        YWriter.WriteLine("    <FIRM_BOSS>" & sNAME & "</FIRM_BOSS>")
+        YWriter.WriteLine("    <FIRM_BOSS>" & System.Security.SecurityElement.Escape(sNAME) & "</FIRM_BOSS>")
 
         YWriter.WriteLine("   </FOOTER>")
         YWriter.WriteLine("  </PAGE>")
