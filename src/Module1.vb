@@ -349,7 +349,7 @@ L0:
                 to_nil = String.Concat(st)
             Else
                 ReDim st(8)
-                st(0) = Space(ots) : st(1) = "<" : st(2) = str : st(3) = nil : st(4) = ">" : st(5) = Trim(zn) : st(6) = "</" : st(7) = str : st(8) = ">"
+                st(0) = Space(ots) : st(1) = "<" : st(2) = str : st(3) = nil : st(4) = ">" : st(5) = Replace(Replace(Replace(Trim(zn), "&", "&amp;"), "<", "&lt;"), ">", "&gt;") : st(6) = "</" : st(7) = str : st(8) = ">"
                 to_nil = String.Concat(st)
             End If
         End If
@@ -631,6 +631,8 @@ L0:
                 Dim treader As System.IO.StreamReader
                 treader = New IO.StreamReader(lResponse.GetResponseStream(), System.Text.Encoding.GetEncoding(1251))
                 InfoVersion = CDec(Mid(treader.ReadLine(), 1, 7))
+                treader.Close()
+                lResponse.Close()
                 tmpvv = CInt(InfoVersion \ 1000000) & "." & CInt((InfoVersion Mod 1000000) \ 10000) & "." & CInt(((InfoVersion Mod 10000) \ 100)) & "." & CInt((InfoVersion Mod 100))
                 NewVers = tmpvv
             End If
@@ -1059,15 +1061,14 @@ L0:
             comZvit.ExecuteNonQuery()
             Dim tbll() As Object = New Object() {30, 21, 11, 4, 7, 12, 11, 8, 15, 15}
             For l As Integer = 0 To 9
-                comZvit.CommandText = "INSERT INTO Zv (GUIDzv, ROW"
+                Dim cols As String = "GUIDzv, ROW"
                 For i As Object = 1 To tbll(l)
-                    comZvit.CommandText = comZvit.CommandText & ", p" & i
+                    cols = cols & ", p" & i
                 Next
-                ' INSERT ... SELECT * fills the listed columns by position, not by name, so the
-                ' column order of each source table decides which value lands in ROW and in each p
-                ' column. tbll(l) gives how many p columns are listed; l = 0 reads Zv1_1, and l =
-                ' 1 to 9 read Zv1 to Zv9.
-                comZvit.CommandText = comZvit.CommandText & ") SELECT * FROM Zv" & IIf(l = 0, "1_1", l)
+                ' The source columns are named in the SELECT, so each value lands in the column of
+                ' the same name whatever the column order of each source table. tbll(l) gives how
+                ' many p columns are listed; l = 0 reads Zv1_1, and l = 1 to 9 read Zv1 to Zv9.
+                comZvit.CommandText = "INSERT INTO Zv (" & cols & ") SELECT " & cols & " FROM Zv" & IIf(l = 0, "1_1", l)
                 comZvit.ExecuteNonQuery()
                 comZvit.CommandText = "DROP TABLE Zv" & IIf(l = 0, "1_1", l)
                 comZvit.ExecuteNonQuery()
