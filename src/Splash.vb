@@ -58,6 +58,9 @@ Public Class Splash
 
         'Pack
         Dim poDB As New JRO.JetEngine
+        If IO.File.Exists(Application.StartupPath & "\Zvit_pck.mdb") Then
+            IO.File.Delete(Application.StartupPath & "\Zvit_pck.mdb")
+        End If
         ' The database is compacted into a copy, and the original is deleted only if that copy
         ' exists. If it is missing, Rename fails and the handler ends the routine, leaving
         ' Zvit.mdb in place.
@@ -98,7 +101,7 @@ er:
             FZVIT = True : Form1.Show() : Form1.txtPoisk.Focus()
         Else
             ' On a network drive the question is skipped and Form3 always opens.
-            If Not My.Computer.FileSystem.GetDriveInfo(Microsoft.VisualBasic.Strings.Left(Application.ExecutablePath, 3)).DriveType = IO.DriveType.Network Then
+            If Not Application.ExecutablePath.StartsWith("\\") AndAlso Not My.Computer.FileSystem.GetDriveInfo(Microsoft.VisualBasic.Strings.Left(Application.ExecutablePath, 3)).DriveType = IO.DriveType.Network Then
                 Dim msg As Integer = MsgBox("Використовувати облікові дані Податкового Блоку?", CType(MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, MsgBoxStyle))
                 If msg = MsgBoxResult.Yes Then
                     FZVIT = False : Form3.Show() : Form3.txtPoisk.Focus()
