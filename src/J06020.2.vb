@@ -28,7 +28,7 @@ Partial Public Class J06020
         ' IIf evaluates both branches, so Form1.lstRee and Form3.List1 are both read whichever
         ' flag FZVIT holds.
         lblTin.Text = Trim(IIf(FZVIT, Form1.lstRee.Text, Form3.List1.Text))
-        If Len(lblTin.Text) > 71 Then lblTin.Text = Strings.Left(lblTin.Text, 90) & "..."
+        If Len(lblTin.Text) > 71 Then lblTin.Text = Strings.Left(lblTin.Text, 71) & "..."
 
         LoadPanel()
         Loading()
