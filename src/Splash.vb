@@ -75,7 +75,7 @@ er:
     End Sub
 #End Region
 
-    Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Splash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'Font Size
         Select Case SystemFonts.DefaultFont.Height
             Case 15
