@@ -4,11 +4,11 @@ Partial Public Class J01081
     Public Sub txt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' If the next index is past the end of pole, the error is skipped and focus does not move.
         On Error Resume Next
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Return Then
             ' Enter is swallowed, so it only moves focus, as Tab does.
             e.SuppressKeyPress = True
         End If
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             pole(sender.tabindex + 1).Focus()
         Else
             ' Any other key, even one that changes nothing, marks the field as edited.

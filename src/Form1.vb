@@ -189,9 +189,9 @@ Public Class Form1
         On Error Resume Next
         ' Enter is suppressed so the text box does not beep. With exactly one match, Enter opens
         ' that profile.
-        If e.KeyValue = 13 Then e.SuppressKeyPress = True
+        If e.KeyValue = Keys.Return Then e.SuppressKeyPress = True
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Return Then
             If lstRee.Items.Count = 1 Then
                 lstRee.SelectedIndex = 0
                 Call SelProfile()

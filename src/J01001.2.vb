@@ -46,8 +46,8 @@ Partial Public Class J01001
 
     Public Sub txt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
-        If e.KeyValue = 13 Then e.SuppressKeyPress = True 'Отмена Enter
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Then e.SuppressKeyPress = True 'Отмена Enter
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             ' Enter or Tab moves to the next column. The last column is 4 for rows 06 to 09, 5 for
             ' rows 16 to 19 and 6 for the rest. From the last column, row 00 jumps to its column 7
             ' and any other row goes to column 1 of the next row.

@@ -80,8 +80,8 @@ Partial Public Class J0100104
     Public Sub txt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         ' Enter is suppressed so it moves like Tab instead of reaching the box.
-        If e.KeyValue = 13 Then e.SuppressKeyPress = True
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Then e.SuppressKeyPress = True
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             ' On the row's last column (5 for rows above 15 without a sixth cell, 6 otherwise), move
             ' to column 1 of the next row: txt156 goes to Pole(16,1), txt213 to Pole(21,4).
             If Strings.Right(sender.name, 1) = IIf(num(Mid(sender.name, 4, 2), 2) > 15 And Pole(CInt(Mid(sender.name, 4, 2)), 6) Is Nothing, 5, 6) Then

@@ -238,8 +238,8 @@ Partial Public Class J01019
     Public Sub txt_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         ' Suppressing Enter keeps the key from reaching the TextBox.
-        If e.KeyValue = 13 Then e.SuppressKeyPress = True
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Then e.SuppressKeyPress = True
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             ' Focus moves to the slot after the sender's TabIndex. If that slot is empty or out of
             ' range, the error is skipped and focus stays put.
             pole(sender.tabindex + 1).Focus()

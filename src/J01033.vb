@@ -125,10 +125,10 @@ Public Class J01033
 
         ' Enter is suppressed and, like Tab, moves focus by the fixed order below. Any other key
         ' marks the field and the document as changed.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Return Then
             e.SuppressKeyPress = True
         End If
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             If Strings.Right(sender.name, 1) = 4 Then
                 If Mid(sender.name, 7, 1) = 7 Then
                     Pole(4, 3).Focus()

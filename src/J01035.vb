@@ -69,11 +69,11 @@ Public Class J01035
         On Error Resume Next
         'Загальні функції полів введення:
         'Enter - відміняємо звуковий сигнал помилки вводу
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Return Then
             e.SuppressKeyPress = True
         End If
         'Опрацьовуємо Enter та Tab - переходи по таблиці введення
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             ' Enter/Tab order: row 1 columns 1–4, Pole(3, 1), Pole(3, 2), row 2 columns 1–4,
             ' Pole(3, 3), Pole(3, 4). When TP = 3 row 4 follows; the cycle then returns to Pole(1,
             ' 1).

@@ -29,8 +29,8 @@ Partial Public Class J06020
     End Sub
     Public Sub txt_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
-        If e.KeyValue = 13 Then e.SuppressKeyPress = True
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Then e.SuppressKeyPress = True
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             sender.selectionstart = Len(sender.text)
             sender.selectionlength = Len(sender.text)
             If Strings.Left(sender.name, 3) = "txt" Then

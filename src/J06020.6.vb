@@ -161,8 +161,8 @@ Partial Public Class J06020
     End Sub
 
     Private Sub NumSheet_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles NumSheet.KeyDown
-        If eventArgs.KeyValue = 13 Then eventArgs.SuppressKeyPress = True
-        If eventArgs.KeyValue = 13 Then BtnSheet_Click(eventSender, eventArgs)
+        If eventArgs.KeyValue = Keys.Return Then eventArgs.SuppressKeyPress = True
+        If eventArgs.KeyValue = Keys.Return Then BtnSheet_Click(eventSender, eventArgs)
     End Sub
 
     Private Sub cmbZem_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmbZem.SelectedIndexChanged

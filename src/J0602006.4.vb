@@ -24,8 +24,8 @@ Partial Public Class J0602006
     Public Sub txt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         ' Enter is suppressed so the key only moves focus.
-        If e.KeyValue = 13 Then e.SuppressKeyPress = True
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Then e.SuppressKeyPress = True
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             sender.selectionstart = Len(sender.text)
             sender.selectionlength = Len(sender.text)
 

@@ -163,10 +163,10 @@ Partial Public Class JE05
     Sub txt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         ' Suppressing Enter keeps the key from reaching the text box.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Return Then
             e.SuppressKeyPress = True
         End If
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Return Or e.KeyValue = Keys.Tab Then
             ' Column 13 is the last one: Enter or Tab there jumps from row 1 to row 7, from row 7
             ' to row 2, and otherwise to the next row's first column.
             If VB.Right(sender.name, 2) = 13 Then
