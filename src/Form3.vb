@@ -159,7 +159,7 @@ Public Class Form3
                 System.Threading.Thread.Sleep(1000)
             Finally
                 If Not zNew Is Nothing Then
-                    CType(zNew, IDisposable).Dispose()
+                    zNew.Dispose()
                 End If
             End Try
             If Dir(zFile) <> "" Then

@@ -360,7 +360,7 @@ Partial Public Class J06020
                 Call mBox("Завантаження завершено.. рядків " & i, 1, 0, "OK", "", "", "", 0)
             Finally
                 If Not sr Is Nothing Then
-                    CType(sr, IDisposable).Dispose()
+                    sr.Dispose()
                 End If
             End Try
         End If
