@@ -235,10 +235,8 @@ Partial Public Class J06020
         cmbDPI.Items.Add(cDPI)
         Errors((Zem * 1500 + 1) * 100 + 1)
 
-        Dim koatuu As Decimal
-        Decimal.TryParse(txtKOATUU.Text, koatuu)
         comRee = New OleDbCommand("SELECT b.OZNBD,a.name FROM D_11city a, D_raj_00 b" & _
-                                  " where a.C_TERRIT='" & CStr(koatuu) & _
+                                  " where a.C_TERRIT='" & CStr(CDec(Val(txtKOATUU.Text))) & _
                                   "' and a.c_region=b.c_reg and a.c_distr=b.c_raj;", dbSpr)
         readZvit = comRee.ExecuteReader()
         If readZvit.HasRows Then
