@@ -37,6 +37,7 @@ Partial Public Class J0100104
             ' that cannot be deleted stays.
             If (InStr(tFile, TN & cDoc & cDocSub) > 0 Or InStr(tFile, TN & cDoc & cDocSubD) > 0) AndAlso InStr(tFile, (MN + 1) & (MN * 3).ToString("00") & YR & cDPI & ".") > 0 Then Kill(tFile)
         Next
+        On Error GoTo ErrWrite
         sLink = "<C_DOC>" & cDoc & "</C_DOC><C_DOC_SUB>{0}</C_DOC_SUB><C_DOC_VER>" & CDec(cDocVer) & "</C_DOC_VER><C_DOC_TYPE>0</C_DOC_TYPE><C_DOC_CNT>" & CN & "</C_DOC_CNT><C_DOC_STAN>" & TP & "</C_DOC_STAN><FILENAME>{1}.XML</FILENAME>"
         For k = 0 To IIf(Pole(1, 2).Text <> "", 1, 0)
             xFile = IIf(k = 0, FileN, FileND) & ".xml"
@@ -164,6 +165,10 @@ Partial Public Class J0100104
         Else
             If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
+        Exit Sub
+ErrWrite:
+        If FF IsNot Nothing Then FF.Close()
+        mBox(Err.Description, 1, 0, "ОК", "", "", "", 2)
     End Sub
 
 End Class

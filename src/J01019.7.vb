@@ -39,7 +39,8 @@ Partial Public Class J01019
             If (InStr(xFile, TN & cDoc & cDocSub) > 0 Or InStr(xFile, TN & cDoc & cDocSubD) > 0) AndAlso InStr(xFile, (MN + 1) & (MN * 3).ToString("00") & YR & cDPI & ".") > 0 Then Kill(xFile)
         Next
 ErrFile:
-        On Error Resume Next
+        On Error GoTo -1
+        On Error GoTo ErrWrite
         e = FileN & ".xml"
         ffNames = ffNames & IIf(ffNames = "", "", vbCrLf) & e
         FF = New StreamWriter(xPath & "\" & e, False, Encoding.GetEncoding(1251))
@@ -166,5 +167,9 @@ ErrFile:
         Else
             If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
+        Exit Sub
+ErrWrite:
+        If FF IsNot Nothing Then FF.Close()
+        mBox(Err.Description, 1, 0, "ОК", "", "", "", 2)
     End Sub
 End Class

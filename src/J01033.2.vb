@@ -39,7 +39,8 @@ Partial Public Class J01033
             If InStr(tFile, TN & cDoc & cDocSub) > 0 AndAlso InStr(tFile, pTP & pMN.ToString("00") & YR & cDPI & ".") > 0 Then Kill(tFile)
         Next
 ErrFile2:
-        On Error Resume Next
+        On Error GoTo -1
+        On Error GoTo ErrWrite
         ' The KVED item is "code  name".
         kv = Split(cmbKVED.Text, "  ", 2)
         ReDim Preserve kv(1)
@@ -112,5 +113,9 @@ ErrFile2:
         Else
             If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
+        Exit Sub
+ErrWrite:
+        If FF IsNot Nothing Then FF.Close()
+        mBox(Err.Description, 1, 0, "ОК", "", "", "", 2)
     End Sub
 End Class

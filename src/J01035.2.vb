@@ -35,7 +35,8 @@ Partial Public Class J01035
             If InStr(tFile, TN & cDoc & cDocSub) > 0 AndAlso InStr(tFile, (MN + 1) & (MN * 3).ToString("00") & YR & cDPI & ".") > 0 Then Kill(tFile)
         Next
 ErrFile2:
-        On Error Resume Next
+        On Error GoTo -1
+        On Error GoTo ErrWrite
         e = FileN & ".xml"
         ffNames = e
         FF = New StreamWriter(xPath & "\" & e, False, Encoding.GetEncoding(1251))
@@ -102,5 +103,9 @@ ErrFile2:
         Else
             If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
+        Exit Sub
+ErrWrite:
+        If FF IsNot Nothing Then FF.Close()
+        mBox(Err.Description, 1, 0, "ОК", "", "", "", 2)
     End Sub
 End Class

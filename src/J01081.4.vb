@@ -32,6 +32,7 @@ Partial Public Class J01081
         For Each tFile As String In Directory.GetFiles(xPath)
             If Path.GetFileName(tFile) Like "*" & TN & cDoc & "?81" & cDocVer & "*" & Strings.Right(FileN, 11) & ".xml" Then Kill(tFile)
         Next
+        On Error GoTo ErrWrite
 
         lnk = ""
         For k = 1 To 4
@@ -118,5 +119,9 @@ Partial Public Class J01081
         Else
             If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
+        Exit Sub
+ErrWrite:
+        If FF IsNot Nothing Then FF.Close()
+        mBox(Err.Description, 1, 0, "ОК", "", "", "", 2)
     End Sub
 End Class

@@ -24,6 +24,7 @@ Partial Public Class J06020
         For Each tFile As String In Directory.GetFiles(xPath)
             If InStr(tFile, Mid(FileN, 5, 16)) > 0 AndAlso InStr(tFile, Mid(FileN, 33) & ".") > 0 Then Kill(tFile)
         Next
+        On Error GoTo ErrWrite
         e = FileN & ".xml"
         ffNames = e
         FF = New StreamWriter(xPath & "\" & e, False, Encoding.GetEncoding(1251))
@@ -100,6 +101,10 @@ Partial Public Class J06020
         Else
             If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
+        Exit Sub
+ErrWrite:
+        If FF IsNot Nothing Then FF.Close()
+        mBox(Err.Description, 1, 0, "ОК", "", "", "", 2)
     End Sub
 
 End Class

@@ -49,6 +49,8 @@ Partial Public Class J30005
             If InStr(tFile, TN & cDoc) > 0 AndAlso InStr(tFile, "512" & YR & cDPI & ".") > 0 Then Kill(tFile)
         Next
 ErrFile2:
+        On Error GoTo -1
+        On Error GoTo ErrWrite
         For i = 1 To 12
             If Pole(1, i).Text <> "" Then j = 1
         Next i
@@ -276,6 +278,10 @@ ErrFile2:
         Else
             If mRes = 2 Then Process.Start(ZvitOKpath, TN & " """ & xPath & "\\""")
         End If
+        Exit Sub
+ErrWrite:
+        If FF IsNot Nothing Then FF.Close()
+        mBox(Err.Description, 1, 0, "ОК", "", "", "", 2)
     End Sub
 
 End Class

@@ -52,6 +52,8 @@ Partial Public Class JE05
             If InStr(fff, TN & cDoc) > 0 AndAlso InStr(fff, "512" & YR & cDPI & ".") > 0 Then Kill(fff)
         Next
 OKK:
+        On Error GoTo -1
+        On Error GoTo ErrWrite
         'check dohodi
         For i = 1 To 12
             If Pole(1, i).Text <> "" Then r1 = 1
@@ -256,6 +258,10 @@ OKK:
             End If
         End If
 
+        Exit Sub
+ErrWrite:
+        If fso2 IsNot Nothing Then fso2.Close()
+        mBox(Err.Description, 1, 0, "ОК", "", "", "", 2)
     End Sub
 
 End Class

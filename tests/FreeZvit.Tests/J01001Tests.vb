@@ -100,6 +100,7 @@ Public Class J01001Tests
         Assert.Contains("<T1RXXXXG1S ROWNUM=""1"">47.11</T1RXXXXG1S>", x)
         ' The next-year advance shows "-" in a quarter and is written empty.
         Assert.Contains("<R08G1 xsi:nil=""true""></R08G1>", x)
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & FileN & ".xml", frm.Button2))
         ' Printing writes the same files into output\; without a KVED there is no attachment.
         Fill(frm, "txt011", "")
         Run(frm, "formFile", False)
@@ -187,6 +188,7 @@ Public Class J01001Tests
         x = Xml("send", Replace(FileN, "F01001", "F01104"))
         Assert.Contains("<T1RXXXXG3 ROWNUM=""1"">120000.00</T1RXXXXG3>", x)
         Assert.Contains("<R06G1D>" & Today.ToString("ddMMyyyy") & "</R06G1D>", x)
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & FileN & ".xml", frm.Button2))
     End Sub
 
     <Fact>

@@ -123,6 +123,7 @@ Public Class J01019Tests
         Assert.Contains("<T1RXXXXG21S ROWNUM=""1"">RED CROSS</T1RXXXXG21S>", a)
         Assert.Contains("<T1RXXXXG3D ROWNUM=""1"">05032025</T1RXXXXG3D>", a)
         Assert.Contains("<T1RXXXXG7 ROWNUM=""2"">2500.00</T1RXXXXG7>", a)
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & fn(0), f.Button2))
         f.Dispose()
     End Sub
 

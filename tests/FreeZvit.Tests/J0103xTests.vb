@@ -108,6 +108,7 @@ Public Class J0103xTests
         ' The print path writes the same document into output\.
         Run(f, "formFile5", False)
         Assert.True(IO.File.Exists(Application.StartupPath & "/output/" & FileN & ".xml"))
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & FileN & ".xml", f.Button2))
         ' Form2's list shows the filing with its file.
         f.Button4.PerformClick()
         Assert.Contains(FileN, FreeZvit.My.MyProject.Forms.Form2.treeZvit.Nodes.Find(GUIDzv, True)(0).Text)
@@ -236,6 +237,7 @@ Public Class J0103xTests
         Assert.Single(IO.Directory.GetFiles(Application.StartupPath & "/send", FileN))
         Run(f, "formFile", False)
         Assert.True(IO.File.Exists(Application.StartupPath & "/output/" & FileN & ".xml"))
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & FileN & ".xml", f.Button2))
     End Sub
 
     <Fact>

@@ -77,6 +77,7 @@ Public Class J01081Tests
         r.Read()
         Assert.Equal(Strings.Left(fn(0), 43), r("FN"))
         r.Close()
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & fn(0), f.Button2))
         f.Dispose()
     End Sub
 
@@ -112,6 +113,7 @@ Public Class J01081Tests
         Assert.Contains("<HZ>1</HZ>", d)
         Assert.Contains("<R005G3>70</R005G3>", d)
         Assert.Contains("<T1RXXXXG2 ROWNUM=""2"">70</T1RXXXXG2>", Xml("output", fn(1)))
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & fn(0), f.Button2))
         f.Dispose()
     End Sub
 

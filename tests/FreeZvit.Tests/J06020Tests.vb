@@ -141,6 +141,7 @@ Public Class J06020Tests
         f.Pole(1, 6) = "" : f.Pole(1, 8) = ""
         Import(f.OpenFileDialog1, f.mnuImpXml)
         Assert.Equal(saved, Plot(f, 1, 14))
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & FileN & ".xml", f.Button2))
 
         ' Print: the same file, into output\ for the template.
         f.GetType().GetMethod("formFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {False})
@@ -244,6 +245,7 @@ Public Class J06020Tests
         Assert.Equal("16010034567890J0602006" & "1000000001" & "10320181601", FileN)
         Assert.Contains("<PERIOD_MONTH>3</PERIOD_MONTH>", Sent())
         Assert.Contains("<PERIOD_TYPE>1</PERIOD_TYPE>", Sent())
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & FileN & ".xml", f.Button2))
     End Sub
 
     <Fact>

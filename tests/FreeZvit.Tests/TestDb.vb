@@ -70,6 +70,21 @@ Public Module TestDb
         Return Application.OpenForms(Application.OpenForms.Count - 1)
     End Function
 
+    ''' <summary>
+    ''' Presses the file button with a folder standing at the path of the file xml, so that file can't
+    ''' be written, and returns what the program then says.
+    ''' </summary>
+    Function Blocked(ByVal xml As String, ByVal button As Button) As String
+        IO.File.Delete(xml)
+        IO.Directory.CreateDirectory(xml)
+        Try
+            button.PerformClick()
+        Finally
+            IO.Directory.Delete(xml)
+        End Try
+        Return FreeZvit.My.MyProject.Forms.Dialog1.Label1.Text
+    End Function
+
     ''' <summary>A private routine or event raiser of a form or control (Filler after typing, OnClick …).</summary>
     Sub Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args() As Object)
         o.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(o, args)
