@@ -75,7 +75,7 @@ Public Class J30005Tests
         Open(2018, #2/10/2019#)
         Typ(2, 1, "2500")
         ' A file that can't be written is told, not reported as formed.
-        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & "16012876543211F3000512100000000051220181601.xml", f.Button2))
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/16012876543211F3000512100000000051220181601.xml", f.Button2))
         f.Button2.PerformClick()
         Dim main As String = IO.File.ReadAllText(Application.StartupPath & "/send/16012876543211F3000512100000000051220181601.xml", Text.Encoding.GetEncoding(1251))
         Assert.Contains("<C_DOC_SUB>005</C_DOC_SUB>", main)

@@ -151,7 +151,7 @@ Public Class JE05Tests
         Dim sched As String = IO.File.ReadAllText(Application.StartupPath & "/send/16012876543211F3050111100000000051220161601.xml", Text.Encoding.GetEncoding(1251))
         Assert.Contains("<R001G2>1000.00</R001G2>", sched)
         Assert.Contains("<R001G3>1378.00</R001G3>", sched)
-        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/" & "16012876543211F3050111100000000051220161601.xml", f.Button2))
+        Assert.DoesNotContain("сформовано", Blocked(Application.StartupPath & "/send/16012876543211F3050111100000000051220161601.xml", f.Button2))
     End Sub
 
     <Fact>
